@@ -1,5 +1,6 @@
 Imports System.Windows.Forms.DataVisualization.Charting
 
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Public Class Form7
     Inherits System.Windows.Forms.Form
 
