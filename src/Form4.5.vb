@@ -901,7 +901,7 @@ Partial Public Class Form4
                     .VerticalAlignment = Element.ALIGN_MIDDLE
                 }
                 tab8.AddCell(c8a7)
-                Dim c8a8 As New PdfPCell(New Phrase("Diâmetro Ideal Químico da amostra em polegadas é " + txt_inicial.Text + " ''", fonte1)) With {
+                Dim c8a8 As New PdfPCell(New Phrase("Diâmetro Ideal Químico da amostra em polegadas é " + txt_pol.Text + " ''", fonte1)) With {
                     .Rotation = 90,
                     .Border = 0,
                     .HorizontalAlignment = Element.ALIGN_LEFT,

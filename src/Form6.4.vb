@@ -645,9 +645,9 @@ Partial Public Class Form6
         '-------------------------------------------------------------------------------------------------------------------------------------------------------------------
         'Origem para Grao 32
         Dim fh, fi, fq, fr, fz, ga, gi, gj, gr, gs, ha, hb, hj, hk, hs, ht As Decimal
-        ' The Min pass starts whether or not the nominal pass ran. This blank test covers only the
-        ' nine Min boxes.
-        If Txt_Cmin.Text = "" Or Txt_SiMin.Text = "" Or Txt_MgMin.Text = "" Or Txt_NiMin.Text = "" Or Txt_CrMin.Text = "" Or Txt_MoMin.Text = "" Or Txt_CuMin.Text = "" Or Txt_VMin.Text = "" Or Txt_ZrMin.Text = "" Then
+        ' The Min pass starts whether or not the nominal pass ran. This blank test covers the nine
+        ' Min boxes and the nine Max boxes that its pair checks read.
+        If Txt_Cmin.Text = "" Or Txt_SiMin.Text = "" Or Txt_MgMin.Text = "" Or Txt_NiMin.Text = "" Or Txt_CrMin.Text = "" Or Txt_MoMin.Text = "" Or Txt_CuMin.Text = "" Or Txt_VMin.Text = "" Or Txt_ZrMin.Text = "" Or Txt_CMax.Text = "" Or Txt_SiMax.Text = "" Or Txt_MgMax.Text = "" Or Txt_NiMax.Text = "" Or Txt_CrMax.Text = "" Or Txt_MoMax.Text = "" Or Txt_CuMax.Text = "" Or Txt_VMax.Text = "" Or Txt_ZrMax.Text = "" Then
             MsgBox("Existe campos em branco! Por favor preencher os dados corretamente!")
             Txt_Cmin.Focus()
         Else
@@ -1071,16 +1071,16 @@ Partial Public Class Form6
             Else
                 MsgBox("Existe campos em branco! Por favor preencher os dados corretamente!")
                 Txt_Cmin.Focus()
-                polMin = ""
-                mmMin = ""
-                inicialMin = ""
+                polMin = 0
+                mmMin = 0
+                inicialMin = 0
             End If
         End If
 
         Dim kd, ke, km, kn, kv, kw, le, lf, ln, lo, lw, lx, mf, mg, mp, mq As Decimal
         ' The Max pass runs after the Min pass whatever the outcome of the first two passes. This
-        ' blank test covers only the nine Max boxes.
-        If Txt_CMax.Text = "" Or Txt_SiMax.Text = "" Or Txt_MgMax.Text = "" Or Txt_NiMax.Text = "" Or Txt_CrMax.Text = "" Or Txt_MoMax.Text = "" Or Txt_CuMax.Text = "" Or Txt_VMax.Text = "" Or Txt_ZrMax.Text = "" Then
+        ' blank test covers the nine Max boxes and the nine nominal boxes that its checks read.
+        If Txt_CMax.Text = "" Or Txt_SiMax.Text = "" Or Txt_MgMax.Text = "" Or Txt_NiMax.Text = "" Or Txt_CrMax.Text = "" Or Txt_MoMax.Text = "" Or Txt_CuMax.Text = "" Or Txt_VMax.Text = "" Or Txt_ZrMax.Text = "" Or txt_C.Text = "" Or txt_Si.Text = "" Or txt_Mg.Text = "" Or txt_Ni.Text = "" Or txt_Cr.Text = "" Or txt_Mo.Text = "" Or txt_Cu.Text = "" Or txt_V.Text = "" Or txt_Zr.Text = "" Then
             MsgBox("Existe campos em branco! Por favor preencher os dados corretamente!")
             txt_C.Focus()
         Else
@@ -1543,9 +1543,9 @@ Partial Public Class Form6
             Else
                 MsgBox("Existe campos em branco! Por favor preencher os dados corretamente!")
                 Txt_CMax.Focus()
-                polMax = ""
-                mmMax = ""
-                inicialMax = ""
+                polMax = 0
+                mmMax = 0
+                inicialMax = 0
             End If
         End If
 

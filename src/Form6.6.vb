@@ -501,7 +501,7 @@ Partial Public Class Form6
                 titulo.AddCell(text4)
 
                 'texto + variáveis (diametro em polegadas)
-                Dim text5 As PdfPCell = New PdfPCell(New Phrase("Diâmetro Ideal Químico da amostra em polegadas é " + txt_inicial.Text + " ''", paragrafoNegrito2)) With {.Rotation = 90}
+                Dim text5 As PdfPCell = New PdfPCell(New Phrase("Diâmetro Ideal Químico da amostra em polegadas é " + txt_pol.Text + " ''", paragrafoNegrito2)) With {.Rotation = 90}
                 text5.Border = 0
                 text5.HorizontalAlignment = PdfPCell.ALIGN_LEFT
                 text5.VerticalAlignment = PdfPCell.ALIGN_MIDDLE
