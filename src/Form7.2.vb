@@ -797,18 +797,18 @@ Partial Public Class Form7
                     ' hardness table.
                     doc.NewPage()
 
-                    ' This is one row of eight cells: the caption, the chart, then six text cells.
+                    ' This is one row of nine cells: the caption, the chart, then seven text cells.
                     ' Once the page is turned to landscape, column order from left to right
-                    ' becomes reading order from top to bottom. A ninth cell would start a second
+                    ' becomes reading order from top to bottom. A tenth cell would start a second
                     ' row instead of adding another line.
-                    Dim table6 As New PdfPTable(8)
+                    Dim table6 As New PdfPTable(9)
                     ' Unlike the other tables, LockedWidth is not set here. iTextSharp therefore
                     ' lays this table out by its width percentage (80 percent by default) of the
                     ' 565-point usable width, about 452 points, not by this TotalWidth.
                     table6.TotalWidth = 500.0F
-                    ' The weights total 0.5 + 2.5 + 6 × 0.5 = 6, so the chart column gets 2.5/6 of
-                    ' the width and each text column 0.5/6.
-                    table6.SetWidths({0.5F, 2.5F, 0.5F, 0.5F, 0.5F, 0.5F, 0.5F, 0.5F})
+                    ' The weights total 0.5 + 2.5 + 7 × 0.5 = 6.5, so the chart column gets 2.5/6.5
+                    ' of the width and each text column 0.5/6.5.
+                    table6.SetWidths({0.5F, 2.5F, 0.5F, 0.5F, 0.5F, 0.5F, 0.5F, 0.5F, 0.5F})
 
                     Dim chart2 As New PdfPCell(New Phrase("Gráfico de Comparação das Curvas de Temperabilidade Jominy Teórica e Prática para Aços ao Boro", fonts2))
                     ' Cell rotation must be a multiple of 90 degrees.

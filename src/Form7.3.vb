@@ -4,13 +4,36 @@ Partial Public Class Form7
     Friend WithEvents txt_FBreal As TextBox
     Friend WithEvents Txt_dimart As TextBox
 
+    ''' <summary>
+    ''' Shows Form6's data and calculated results, read from its default instance as the report and
+    ''' Button5 do.
+    ''' </summary>
+    Private Sub Form7_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Dim shown As TextBox() = {txt_C, txt_Si, txt_Mg, txt_Ni, txt_Cr, txt_Mo, txt_Cu, txt_V, txt_Zr, txt_Bo, txt_pol, txt_mm, txt_inicial, txt_mart, txt_00, txt_1, txt_2, txt_3, txt_4, txt_5, txt_6, txt_7, txt_8, txt_9, txt_10, txt_11, txt_12, txt_13, txt_14, txt_T, txt_grao, txt_fab, txt_id, txt_n, txt_serie}
+        Dim calculated As TextBox() = {Form6.txt_C, Form6.txt_Si, Form6.txt_Mg, Form6.txt_Ni, Form6.txt_Cr, Form6.txt_Mo, Form6.txt_Cu, Form6.txt_V, Form6.txt_Zr, Form6.Txt_Bo, Form6.txt_pol, Form6.txt_mm, Form6.txt_inicial, Form6.txt_mart, Form6.txt_00, Form6.txt_1, Form6.txt_2, Form6.txt_3, Form6.txt_4, Form6.txt_5, Form6.txt_6, Form6.txt_7, Form6.txt_8, Form6.txt_9, Form6.txt_10, Form6.txt_11, Form6.txt_12, Form6.txt_13, Form6.txt_14, Form6.txt_T, Form6.txt_grao, Form6.txt_fab, Form6.txt_id, Form6.txt_n, Form6.txt_serie}
+        For i As Integer = 0 To shown.Length - 1
+            shown(i).Text = calculated(i).Text
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Empties what a user types on this screen and the chart. The values shown from Form6 stay.
+    ''' </summary>
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        For Each box As TextBox In {txt_esp00, txt_esp1, txt_esp2, txt_esp3, txt_esp4, txt_esp5, txt_esp6, txt_esp7, txt_esp8, txt_esp9, txt_esp10, txt_esp11, txt_esp12, txt_esp13, txt_esp14, Txt_dimart, txt_FBreal}
+            box.Text = ""
+        Next
+        Chart1.Series.Clear()
+        txt_esp00.Focus()
+    End Sub
+
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         ' Form1 is the VB default instance, so the shared form is shown rather than a new one.
         Form1.Show()
         Me.Close()
     End Sub
 
-    Private Sub Button5_Click(sender As Object, e As EventArgs)
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
         Dim dima As Decimal
         ' Only empty text is skipped; any other text goes straight to conversion.
         If Txt_dimart.Text <> "" Then
@@ -40,7 +63,7 @@ Partial Public Class Form7
     Private Sub Txt_dimart_TextChanged(sender As Object, e As EventArgs)
     End Sub
 
-    Private Sub Txt_dimart_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub Txt_dimart_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Txt_dimart.KeyPress
         ' Backspace must stay allowed or digits could not be erased. Char.IsNumber also accepts
         ' other Unicode numeric characters, not only 0 to 9.
         If Not Char.IsNumber(e.KeyChar) And e.KeyChar <> vbBack And e.KeyChar <> "," Then
