@@ -431,7 +431,7 @@ Partial Public Class Form4
                 If txt_mm.Text <= 105 Then
                     '1/2
                     ft2 = 3.03987 - (0.0855161 * ft88) + (0.00138048 * (ft88 * ft88)) - (0.00000998717 * (ft88 * ft88 * ft88)) + (0.0000000264963 * (ft88 * ft88 * ft88 * ft88)) + (0.00000000000546044 * (ft88 * ft88 * ft88 * ft88 * ft88))
-                ElseIf txt_mm.Text > 105.5 Then
+                ElseIf txt_mm.Text > 105 Then
                     ft2 = 1
                 End If
 
@@ -845,7 +845,7 @@ Partial Public Class Form4
                 If mmMin <= 105 Then
                     '1/2
                     ft2Min = 3.03987 - (0.0855161 * ft88Min) + (0.00138048 * (ft88Min * ft88Min)) - (0.00000998717 * (ft88Min * ft88Min * ft88Min)) + (0.0000000264963 * (ft88Min * ft88Min * ft88Min * ft88Min)) + (0.00000000000546044 * (ft88Min * ft88Min * ft88Min * ft88Min * ft88Min))
-                ElseIf mmMin > 105.5 Then
+                ElseIf mmMin > 105 Then
                     ft2Min = 1
                 End If
                 If mmMin <= 122.5 Then
@@ -1191,7 +1191,7 @@ Partial Public Class Form4
                     If mmMax <= 105 Then
                         '1/2
                         ft2Max = 3.03987 - (0.0855161 * ft88Max) + (0.00138048 * (ft88Max * ft88Max)) - (0.00000998717 * (ft88Max * ft88Max * ft88Max)) + (0.0000000264963 * (ft88Max * ft88Max * ft88Max * ft88Max)) + (0.00000000000546044 * (ft88Max * ft88Max * ft88Max * ft88Max * ft88Max))
-                    ElseIf mmMax > 105.5 Then
+                    ElseIf mmMax > 105 Then
                         ft2Max = 1
                     End If
                     If mmMax <= 122.5 Then

@@ -32,10 +32,14 @@ Public Class Form4Tests
         Return {screen.txt_n, screen.txt_id, screen.txt_serie, screen.txt_grao, screen.txt_T, screen.txt_fab}
     End Function
 
-    Private Function Calculate() As List(Of String)
+    Private Sub TypeComposition()
         Type(Composition()(0), {"0,40", "0,25", "0,80", "0,10", "1,00", "0,20", "0,10", "0,05", "0,00"})
         Type(Composition()(1), {"0,38", "0,20", "0,75", "0,05", "0,95", "0,18", "0,05", "0,00", "0,00"})
         Type(Composition()(2), {"0,42", "0,30", "0,85", "0,15", "1,05", "0,22", "0,15", "0,06", "0,01"})
+    End Sub
+
+    Private Function Calculate() As List(Of String)
+        TypeComposition()
         Return Click(screen.Btt_calcular)
     End Function
 
@@ -51,6 +55,15 @@ Public Class Form4Tests
         Assert.Equal({"5,44", "138,05", "56,295", "42,705"}, Texts({screen.txt_pol, screen.txt_mm, screen.txt_inicial, screen.txt_mart}))
         ' Above 52,5 mm the first positions keep the initial hardness; the later ones divide it.
         Assert.Equal({"56,295", "56,295", "55,633", "46,974", "39,802"}, Texts({screen.txt_00, screen.txt_4, screen.txt_5, screen.txt_9, screen.txt_14}))
+    End Sub
+
+    <Fact>
+    Public Sub CalcularJustAbove105MillimetresDividesTheHalfInchPointBy1()
+        TypeComposition()
+        Type({screen.txt_Cr, screen.Txt_CrMin, screen.Txt_CrMax}, {"0,65", "0,60", "0,70"})
+        Assert.Empty(Click(screen.Btt_calcular))
+        Assert.Equal("105,02", screen.txt_mm.Text)
+        Assert.Equal(screen.txt_00.Text, screen.txt_2.Text)
     End Sub
 
     <Fact>
