@@ -94,7 +94,7 @@ Partial Public Class Form4
             End If
 
             'verificação minima
-            If txt_C.Text < 0.01 Or txt_C.Text > 1.95 Then
+            If txt_C.Text < 0.01 Or txt_C.Text > 0.9 Then
                 MsgBox("ERRO! Conforme a Norma ASTM A255-10, a porcentagem de Carbono(C) não deve ultrapassar o limite de 0,01% á 0,90%!")
                 txt_C.Text = ""
                 txt_C.Focus()
@@ -399,8 +399,7 @@ Partial Public Class Form4
                     txt_mart.Text = mart
                     txt_mart.Text = String.Format("{0:N3}", mart)
                 Else
-                    ' Reached when a factor check above emptied a nominal box, for example the
-                    ' carbon branch that clears txt_C for C above 0.90.
+                    ' Reached when a factor check above emptied a nominal box.
                     txt_inicial.Text = ""
                     txt_mart.Text = ""
                 End If

@@ -88,9 +88,8 @@ Partial Public Class Form6
                 Txt_ZrMin.Focus()
             End If
 
-            ' Nominal carbon passes this check up to 1.95. A value above 0.90 is turned away by
-            ' the carbon factor chain below, whose Else shows the message and clears txt_C.
-            If CDbl(txt_C.Text) < 0.01 Or CDbl(txt_C.Text) > 1.95 Then
+            ' Nominal carbon must lie between 0.01 and 0.90, as the message says.
+            If CDbl(txt_C.Text) < 0.01 Or CDbl(txt_C.Text) > 0.9 Then
                 MsgBox("ERRO! Conforme a Norma ASTM A255-10, a porcentagem de Carbono(C) não deve ultrapassar o limite de 0,01% á 0,90%!")
                 txt_C.Text = ""
                 txt_C.Focus()
@@ -1134,7 +1133,7 @@ Partial Public Class Form6
 
             ' The nominal checks are repeated because the gate below reads the nominal boxes. A
             ' value rejected here is cleared, so the gate sends this pass to its Else.
-            If CDbl(txt_C.Text) < 0.01 Or CDbl(txt_C.Text) > 1.95 Then
+            If CDbl(txt_C.Text) < 0.01 Or CDbl(txt_C.Text) > 0.9 Then
                 MsgBox("ERRO! Conforme a Norma ASTM A255-10, a porcentagem de Carbono(C) não deve ultrapassar o limite de 0,01% á 0,90%!")
                 txt_C.Text = ""
                 txt_C.Focus()

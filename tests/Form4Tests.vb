@@ -84,9 +84,9 @@ Public Class Form4Tests
         Assert.Equal({"", ""}, Texts({screen.Txt_SiMin, screen.Txt_SiMax}))
         screen.Txt_SiMin.Text = "0,20"
         screen.Txt_SiMax.Text = "0,35"
-        screen.txt_Cr.Text = "2,60"
-        Assert.Contains("Cromo(Cr) não deve ultrapassar o limite de 2,50%", Click(screen.Btt_calcular).First())
-        Assert.Equal("", screen.txt_Cr.Text)
+        screen.txt_C.Text = "0,95"
+        Assert.Contains("Carbono(C) não deve ultrapassar o limite de 0,01% á 0,90%", Click(screen.Btt_calcular).First())
+        Assert.Equal("", screen.txt_C.Text)
     End Sub
 
     <Fact>

@@ -74,9 +74,9 @@ Public Class Form6Tests
         Assert.Equal({"", ""}, Texts({screen.Txt_MgMin, screen.Txt_MgMax}))
         screen.Txt_MgMin.Text = "0,45"
         screen.Txt_MgMax.Text = "0,55"
-        screen.txt_Ni.Text = "3,60"
-        Assert.Contains("Niquel(Ni) não deve ser nula ou ultrapassar o limite de 3,50%", Click(screen.Btt_calcular).First())
-        Assert.Equal("", screen.txt_Ni.Text)
+        screen.txt_C.Text = "0,95"
+        Assert.Contains("Carbono(C) não deve ultrapassar o limite de 0,01% á 0,90%", Click(screen.Btt_calcular).First())
+        Assert.Equal("", screen.txt_C.Text)
     End Sub
 
     <Fact>
