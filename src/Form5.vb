@@ -17,8 +17,9 @@ Public Class Form5
     Private Sub Form5_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Form4 is the default instance that opened this screen.
         Dim calculadas As TextBox() = {Form4.txt_00, Form4.txt_1, Form4.txt_2, Form4.txt_3, Form4.txt_4, Form4.txt_5, Form4.txt_6, Form4.txt_7, Form4.txt_8, Form4.txt_9, Form4.txt_10, Form4.txt_11, Form4.txt_12, Form4.txt_13, Form4.txt_14}
+        Dim mostradas As TextBox() = Teoricas()
         For i As Integer = 0 To 14
-            Teoricas()(i).Text = calculadas(i).Text
+            mostradas(i).Text = calculadas(i).Text
         Next
     End Sub
 
@@ -33,9 +34,11 @@ Public Class Form5
                 {.ChartType = SeriesChartType.Spline, .Color = Color.Blue, .BorderWidth = 1}
             Dim series2 As New Series("Curva de Temperabilidade Jominy Prática") With
                 {.ChartType = SeriesChartType.Spline, .Color = Color.Red, .BorderWidth = 1}
-            For i As Integer = 0 To 14
-                series1.Points.AddY(Convert.ToDouble(CDec(Teoricas()(i).Text)))
-                series2.Points.AddY(Convert.ToDouble(CDec(Praticas()(i).Text)))
+            For Each box As TextBox In Teoricas()
+                series1.Points.AddY(Convert.ToDouble(CDec(box.Text)))
+            Next
+            For Each box As TextBox In Praticas()
+                series2.Points.AddY(Convert.ToDouble(CDec(box.Text)))
             Next
             Chart1.Series.Add(series1)
             Chart1.Series.Add(series2)
