@@ -567,7 +567,7 @@ Partial Public Class Form6
                 ' ft9 to ft14 have no cutoff. They are always taken from their polynomials, at any
                 ' diameter.
                 ft9 = 12.7759 - 0.267261 * ft88 + 0.00240278 * (ft88 * ft88) - 1.00713E-05 * (ft88 * ft88 * ft88) + 1.72914E-08 * (ft88 * ft88 * ft88 * ft88) - 4.94824E-12 * (ft88 * ft88 * ft88 * ft88 * ft88)
-                ft10 = 11.4394 - 0.17577 * ft88 + 0.000641712 * (ft88 * ft88) + 5.14585E-06 * (ft88 * ft88 * ft88) - 4.4737E-08 * (ft88 * ft88 * ft88 * ft88) + 9.20061E-10 * (ft88 * ft88 * ft88 * ft88 * ft88)
+                ft10 = 11.4394 - 0.17577 * ft88 + 0.000641712 * (ft88 * ft88) + 5.14585E-06 * (ft88 * ft88 * ft88) - 4.4737E-08 * (ft88 * ft88 * ft88 * ft88) + 9.20061E-11 * (ft88 * ft88 * ft88 * ft88 * ft88)
                 ft11 = 10.0009 - 0.099856 * ft88 - 0.000621697 * (ft88 * ft88) + 1.4892E-05 * (ft88 * ft88 * ft88) - 8.07801E-08 * (ft88 * ft88 * ft88 * ft88) + 1.4357E-10 * (ft88 * ft88 * ft88 * ft88 * ft88)
                 ft12 = 21.5687 - 0.57096 * ft88 + 0.00707779 * (ft88 * ft88) - 4.71456E-05 * (ft88 * ft88 * ft88) + 1.64959E-07 * (ft88 * ft88 * ft88 * ft88) - 2.39499E-10 * (ft88 * ft88 * ft88 * ft88 * ft88)
                 ft13 = 43.7678 - 1.47943 * ft88 + 0.02180008 * (ft88 * ft88) - 0.000164441 * (ft88 * ft88 * ft88) + 6.24269E-07 * (ft88 * ft88 * ft88 * ft88) - 9.47543E-10 * (ft88 * ft88 * ft88 * ft88 * ft88)
@@ -1038,7 +1038,7 @@ Partial Public Class Form6
 
                 ft9Min = 12.7759 - 0.267261 * ft88Min + 0.00240278 * (ft88Min * ft88Min) - 1.00713E-05 * (ft88Min * ft88Min * ft88Min) + 1.72914E-08 * (ft88Min * ft88Min * ft88Min * ft88Min) - 4.94824E-12 * (ft88Min * ft88Min * ft88Min * ft88Min * ft88Min)
 
-                ft10Min = 11.4394 - 0.17577 * ft88Min + 0.000641712 * (ft88Min * ft88Min) + 5.14585E-06 * (ft88Min * ft88Min * ft88Min) - 4.4737E-08 * (ft88Min * ft88Min * ft88Min * ft88Min) + 9.20061E-10 * (ft88Min * ft88Min * ft88Min * ft88Min * ft88Min)
+                ft10Min = 11.4394 - 0.17577 * ft88Min + 0.000641712 * (ft88Min * ft88Min) + 5.14585E-06 * (ft88Min * ft88Min * ft88Min) - 4.4737E-08 * (ft88Min * ft88Min * ft88Min * ft88Min) + 9.20061E-11 * (ft88Min * ft88Min * ft88Min * ft88Min * ft88Min)
 
                 ft11Min = 10.0009 - 0.099856 * ft88Min - 0.000621697 * (ft88Min * ft88Min) + 1.4892E-05 * (ft88Min * ft88Min * ft88Min) - 8.07801E-08 * (ft88Min * ft88Min * ft88Min * ft88Min) + 1.4357E-10 * (ft88Min * ft88Min * ft88Min * ft88Min * ft88Min)
 
@@ -1507,7 +1507,7 @@ Partial Public Class Form6
 
                 ft9Max = 12.7759 - 0.267261 * ft88Max + 0.00240278 * (ft88Max * ft88Max) - 1.00713E-05 * (ft88Max * ft88Max * ft88Max) + 1.72914E-08 * (ft88Max * ft88Max * ft88Max * ft88Max) - 4.94824E-12 * (ft88Max * ft88Max * ft88Max * ft88Max * ft88Max)
 
-                ft10Max = 11.4394 - 0.17577 * ft88Max + 0.000641712 * (ft88Max * ft88Max) + 5.14585E-06 * (ft88Max * ft88Max * ft88Max) - 4.4737E-08 * (ft88Max * ft88Max * ft88Max * ft88Max) + 9.20061E-10 * (ft88Max * ft88Max * ft88Max * ft88Max * ft88Max)
+                ft10Max = 11.4394 - 0.17577 * ft88Max + 0.000641712 * (ft88Max * ft88Max) + 5.14585E-06 * (ft88Max * ft88Max * ft88Max) - 4.4737E-08 * (ft88Max * ft88Max * ft88Max * ft88Max) + 9.20061E-11 * (ft88Max * ft88Max * ft88Max * ft88Max * ft88Max)
 
                 ft11Max = 10.0009 - 0.099856 * ft88Max - 0.000621697 * (ft88Max * ft88Max) + 1.4892E-05 * (ft88Max * ft88Max * ft88Max) - 8.07801E-08 * (ft88Max * ft88Max * ft88Max * ft88Max) + 1.4357E-10 * (ft88Max * ft88Max * ft88Max * ft88Max * ft88Max)
 

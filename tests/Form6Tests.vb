@@ -91,6 +91,19 @@ Public Class Form6Tests
     End Sub
 
     <Fact>
+    Public Sub CurvesOfADeepHardeningSteelDoNotRiseBetween25And35mm()
+        Type(Composition()(0), {"0,30", "0,25", "1,20", "0,10", "0,20", "0,05", "0,10", "0,01", "0,01", "0,002"})
+        Type(Composition()(1), {"0,28", "0,15", "1,10", "0,05", "0,15", "0,03", "0,05", "0,01", "0,01", "0,001"})
+        Type(Composition()(2), {"0,33", "0,35", "1,35", "0,20", "0,25", "0,08", "0,20", "0,02", "0,02", "0,003"})
+        Click(screen.Btt_calcular)
+        Click(screen.Btt_grafico)
+        Assert.Equal("95,33", screen.txt_mm.Text)
+        For Each curve As Double() In Curves().Select(Function(series) Values(series)).Concat({Numbers(Hardness())})
+            Assert.True(curve(9) >= curve(10) AndAlso curve(10) >= curve(11), String.Join("; ", curve))
+        Next
+    End Sub
+
+    <Fact>
     Public Sub GraficoWithoutHardnessWarnsAndLeavesNoCurve()
         Assert.StartsWith("Não existem indices de dureza", Assert.Single(Click(screen.Btt_grafico)))
         Assert.Empty(Curves())
