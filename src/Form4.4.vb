@@ -16,17 +16,18 @@ Partial Public Class Form4
     Private Sub Btt_calcular_Click(sender As Object, e As EventArgs) Handles Btt_calcular.Click
 
         'Para o campo nominal
-        If txt_C.Text = "" Or txt_Si.Text = "" Or txt_Mg.Text = "" Or txt_Ni.Text = "" Or txt_Cr.Text = "" Or txt_Mo.Text = "" Or txt_Cu.Text = "" Or txt_V.Text = "" Or txt_Zr.Text = "" Or Txt_Cmin.Text = "" Or Txt_SiMin.Text = "" Or Txt_MgMin.Text = "" Or Txt_NiMin.Text = "" Or Txt_CrMin.Text = "" Or Txt_MoMin.Text = "" Or Txt_CuMin.Text = "" Or Txt_VMin.Text = "" Or Txt_ZrMin.Text = "" Or Txt_CMax.Text = "" Or Txt_SiMax.Text = "" Or Txt_MgMax.Text = "" Or Txt_NiMax.Text = "" Or Txt_CrMax.Text = "" Or Txt_MoMax.Text = "" Or Txt_CuMax.Text = "" Or Txt_VMax.Text = "" Or Txt_ZrMax.Text = "" Then
-            ' Any of the 27 boxes empty stops the nominal pass. Converting an empty string for the
-            ' comparisons below would raise an InvalidCastException.
+        If Not IsNumeric(txt_C.Text) Or Not IsNumeric(txt_Si.Text) Or Not IsNumeric(txt_Mg.Text) Or Not IsNumeric(txt_Ni.Text) Or Not IsNumeric(txt_Cr.Text) Or Not IsNumeric(txt_Mo.Text) Or Not IsNumeric(txt_Cu.Text) Or Not IsNumeric(txt_V.Text) Or Not IsNumeric(txt_Zr.Text) Or Not IsNumeric(Txt_Cmin.Text) Or Not IsNumeric(Txt_SiMin.Text) Or Not IsNumeric(Txt_MgMin.Text) Or Not IsNumeric(Txt_NiMin.Text) Or Not IsNumeric(Txt_CrMin.Text) Or Not IsNumeric(Txt_MoMin.Text) Or Not IsNumeric(Txt_CuMin.Text) Or Not IsNumeric(Txt_VMin.Text) Or Not IsNumeric(Txt_ZrMin.Text) Or Not IsNumeric(Txt_CMax.Text) Or Not IsNumeric(Txt_SiMax.Text) Or Not IsNumeric(Txt_MgMax.Text) Or Not IsNumeric(Txt_NiMax.Text) Or Not IsNumeric(Txt_CrMax.Text) Or Not IsNumeric(Txt_MoMax.Text) Or Not IsNumeric(Txt_CuMax.Text) Or Not IsNumeric(Txt_VMax.Text) Or Not IsNumeric(Txt_ZrMax.Text) Then
+            ' Any of the 27 boxes empty, or holding no number such as a lone comma, stops the
+            ' nominal pass. Converting such text for the comparisons below would raise an
+            ' InvalidCastException.
             MsgBox("Existe campos em branco! Por favor preencher os dados corretamente!")
             txt_C.Focus()
         Else
 
             ' Comparing a Text string with a number makes VB convert the text to Double under the
             ' current culture, so "0,25" reads as 0.25 on a comma-decimal system. Text that is not
-            ' a number raises an InvalidCastException here. The blank test above keeps empty
-            ' strings out of these first comparisons.
+            ' a number raises an InvalidCastException here. The test above keeps empty and
+            ' non-numeric text out of these first comparisons.
             If Txt_Cmin.Text < 0.01 Or Txt_CMax.Text > 0.9 Then
                 ' This literal spans two source lines, so the message includes the line break and
                 ' the indentation spaces.
@@ -119,13 +120,13 @@ Partial Public Class Form4
                 txt_Cr.Text = ""
                 txt_Cr.Focus()
             End If
-            If txt_Mo.Text < 0.01 Or txt_Mo.Text > 0.55 Then
+            If txt_Mo.Text < 0 Or txt_Mo.Text > 0.55 Then
                 MsgBox("ERRO! Conforme a Norma ASTM A255-10, a porcentagem de Molibdênio(Mo) não deve ultrapassar o limite de 0,55% !")
                 txt_Mo.Text = ""
                 txt_Mo.Focus()
             End If
-            ' Cu, V and Zr get only an upper limit here, so a nominal 0 is accepted. Nominal Mo
-            ' above needs at least 0.01 even though its minimum box accepts 0.
+            ' Cu, V and Zr get only an upper limit here, so a nominal 0 is accepted, as it is for
+            ' Mo above.
             If txt_Cu.Text > 0.55 Then
                 MsgBox("ERRO! Conforme a Norma ASTM A255-10, a porcentagem de Cobre(Cu) não deve ultrapassar o limite de 0,55%!")
                 txt_Cu.Text = ""
@@ -227,7 +228,7 @@ Partial Public Class Form4
                     txt_fmMg.Text = fmmg
                     txt_fmMg.Text = String.Format("{0:N3}", fmmg)
 
-                ElseIf 1.2 < permg < 1.95 Then
+                ElseIf permg > 1.2 And permg <= 1.95 Then
                     fmmg = (5.1 * permg) - 1.12
                     txt_fmMg.Text = fmmg
                     txt_fmMg.Text = String.Format("{0:N3}", fmmg)
@@ -592,10 +593,10 @@ Partial Public Class Form4
         End If
 
         'Para o campo minimo e maximo
-        If txt_C.Text = "" Or txt_Si.Text = "" Or txt_Mg.Text = "" Or txt_Ni.Text = "" Or txt_Cr.Text = "" Or txt_Mo.Text = "" Or txt_Cu.Text = "" Or txt_V.Text = "" Or txt_Zr.Text = "" Or Txt_Cmin.Text = "" Or Txt_SiMin.Text = "" Or Txt_MgMin.Text = "" Or Txt_NiMin.Text = "" Or Txt_CrMin.Text = "" Or Txt_MoMin.Text = "" Or Txt_CuMin.Text = "" Or Txt_VMin.Text = "" Or Txt_ZrMin.Text = "" Or Txt_CMax.Text = "" Or Txt_SiMax.Text = "" Or Txt_MgMax.Text = "" Or Txt_NiMax.Text = "" Or Txt_CrMax.Text = "" Or Txt_MoMax.Text = "" Or Txt_CuMax.Text = "" Or Txt_VMax.Text = "" Or Txt_ZrMax.Text = "" Then
-            ' Reached when any of the 27 boxes is empty, including a box emptied by a failed range
-            ' check or factor check in the nominal pass. In that case both the minimum and the
-            ' maximum passes are skipped as a whole.
+        If Not IsNumeric(txt_C.Text) Or Not IsNumeric(txt_Si.Text) Or Not IsNumeric(txt_Mg.Text) Or Not IsNumeric(txt_Ni.Text) Or Not IsNumeric(txt_Cr.Text) Or Not IsNumeric(txt_Mo.Text) Or Not IsNumeric(txt_Cu.Text) Or Not IsNumeric(txt_V.Text) Or Not IsNumeric(txt_Zr.Text) Or Not IsNumeric(Txt_Cmin.Text) Or Not IsNumeric(Txt_SiMin.Text) Or Not IsNumeric(Txt_MgMin.Text) Or Not IsNumeric(Txt_NiMin.Text) Or Not IsNumeric(Txt_CrMin.Text) Or Not IsNumeric(Txt_MoMin.Text) Or Not IsNumeric(Txt_CuMin.Text) Or Not IsNumeric(Txt_VMin.Text) Or Not IsNumeric(Txt_ZrMin.Text) Or Not IsNumeric(Txt_CMax.Text) Or Not IsNumeric(Txt_SiMax.Text) Or Not IsNumeric(Txt_MgMax.Text) Or Not IsNumeric(Txt_NiMax.Text) Or Not IsNumeric(Txt_CrMax.Text) Or Not IsNumeric(Txt_MoMax.Text) Or Not IsNumeric(Txt_CuMax.Text) Or Not IsNumeric(Txt_VMax.Text) Or Not IsNumeric(Txt_ZrMax.Text) Then
+            ' Reached when any of the 27 boxes is empty or holds no number, including a box
+            ' emptied by a failed range check or factor check in the nominal pass. In that case
+            ' both the minimum and the maximum passes are skipped as a whole.
             MsgBox("Existe campos em branco! Por favor preencher os dados corretamente!")
             txt_C.Focus()
             ' Clearing removes the nominal DI and initial hardness just shown, while txt_00 and
@@ -709,7 +710,7 @@ Partial Public Class Form4
                 'verificar se a porcentagem de Manganês(%Mn) varia no intervalo de 0.01% < Mn < 1.95%.
                 If permgMin <= 1.2 Then
                     fmmgMin = (3.3333 * permgMin) + 1
-                ElseIf 1.2 < permgMin < 1.95 Then
+                ElseIf permgMin > 1.2 And permgMin <= 1.95 Then
                     fmmgMin = (5.1 * permgMin) - 1.12
                 Else
                     MsgBox("ERRO! Conforme a Norma ASTM A255-10, a porcentagem de Manganês(Mg) não deve ultrapassar o limite de 0,01% á 1,95%!")
@@ -797,7 +798,7 @@ Partial Public Class Form4
                 mmMin = polMin / 0.03937
 
                 '5) Calculo da porcentagem de Martensita no centro da barra
-                If txt_C.Text <> "" And txt_Si.Text <> "" And txt_Mg.Text <> "" And txt_Ni.Text <> "" And txt_Cr.Text <> "" And txt_Mo.Text <> "" And txt_Cu.Text <> "" And txt_V.Text <> "" And txt_Zr.Text <> "" Then
+                If Txt_Cmin.Text <> "" And Txt_SiMin.Text <> "" And Txt_MgMin.Text <> "" And Txt_NiMin.Text <> "" And Txt_CrMin.Text <> "" And Txt_MoMin.Text <> "" And Txt_CuMin.Text <> "" And Txt_VMin.Text <> "" And Txt_ZrMin.Text <> "" Then
                     '5) Calculo da porcentagem de Ferrita e Perlita no centro da barra
                     percMin = Txt_Cmin.Text
                     persiMin = Txt_SiMin.Text
@@ -1016,7 +1017,7 @@ Partial Public Class Form4
                 End If
 
                 '1) calculo do fator multiplicador
-                If txt_C.Text <> "" And txt_Si.Text <> "" And txt_Mg.Text <> "" And txt_Ni.Text <> "" And txt_Cr.Text <> "" And txt_Mo.Text <> "" And txt_Cu.Text <> "" And txt_V.Text <> "" And txt_Zr.Text <> "" Then
+                If Txt_CMax.Text <> "" And Txt_SiMax.Text <> "" And Txt_MgMax.Text <> "" And Txt_NiMax.Text <> "" And Txt_CrMax.Text <> "" And Txt_MoMax.Text <> "" And Txt_CuMax.Text <> "" And Txt_VMax.Text <> "" And Txt_ZrMax.Text <> "" Then
                     ' The maximum pass uses the same formulas on the Max boxes, and its results
                     ' stay in the Max variables.
                     percMax = Txt_CMax.Text
@@ -1060,7 +1061,7 @@ Partial Public Class Form4
                     'verificar se a porcentagem de Manganês(%Mn) varia no intervalo de 0.01% < Mn < 1.95%.
                     If permgMax <= 1.2 Then
                         fmmgMax = (3.3333 * permgMax) + 1
-                    ElseIf 1.2 < permgMax < 1.95 Then
+                    ElseIf permgMax > 1.2 And permgMax <= 1.95 Then
                         fmmgMax = (5.1 * permgMax) - 1.12
                     Else
                         MsgBox("ERRO! Conforme a Norma ASTM A255-10, a porcentagem de Manganês(Mg) não deve ultrapassar o limite de 0,01% á 1,95%!")

@@ -58,9 +58,9 @@ Partial Public Class Form4
                 Dim fonte1 As iTextSharp.text.Font
                 ' There are three Times Roman sizes: 12 pt for headings, 20 pt for the main title
                 ' and 11 pt for all table text.
-                font = New iTextSharp.text.Font(iTextSharp.text.Font.FontFamily.TIMES_ROMAN, 12, Me.Font.Bold, BaseColor.BLACK)
-                fonte = New iTextSharp.text.Font(iTextSharp.text.Font.FontFamily.TIMES_ROMAN, 20, Me.Font.Italic, BaseColor.BLACK)
-                fonte1 = New iTextSharp.text.Font(iTextSharp.text.Font.FontFamily.TIMES_ROMAN, 11, Me.Font.Bold, BaseColor.BLACK)
+                font = New iTextSharp.text.Font(iTextSharp.text.Font.FontFamily.TIMES_ROMAN, 12, iTextSharp.text.Font.BOLD, BaseColor.BLACK)
+                fonte = New iTextSharp.text.Font(iTextSharp.text.Font.FontFamily.TIMES_ROMAN, 20, iTextSharp.text.Font.ITALIC, BaseColor.BLACK)
+                fonte1 = New iTextSharp.text.Font(iTextSharp.text.Font.FontFamily.TIMES_ROMAN, 11, iTextSharp.text.Font.BOLD, BaseColor.BLACK)
 
                 Dim paragrafo As iTextSharp.text.Paragraph
                 paragrafo = New iTextSharp.text.Paragraph("Relatório de Ensaio Jominy com Análise Gráfica da Curva de Temperabilidade Calculada", font)

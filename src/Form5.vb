@@ -29,7 +29,7 @@ Public Class Form5
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Chart1.Series.Clear()
-        If Praticas().All(Function(box) box.Text <> "") Then
+        If Teoricas().Concat(Praticas()).All(Function(box) IsNumeric(box.Text)) Then
             Dim series1 As New Series("Curva de Temperabilidade Jominy Teórica") With
                 {.ChartType = SeriesChartType.Spline, .Color = Color.Blue, .BorderWidth = 1}
             Dim series2 As New Series("Curva de Temperabilidade Jominy Prática") With

@@ -55,6 +55,10 @@ Public Class Form4Tests
         Assert.Equal({"5,44", "138,05", "56,295", "42,705"}, Texts({screen.txt_pol, screen.txt_mm, screen.txt_inicial, screen.txt_mart}))
         ' Above 52,5 mm the first positions keep the initial hardness; the later ones divide it.
         Assert.Equal({"56,295", "56,295", "55,633", "46,974", "39,802"}, Texts({screen.txt_00, screen.txt_4, screen.txt_5, screen.txt_9, screen.txt_14}))
+        ' A steel without molybdenum takes the factor 1.
+        Type({screen.txt_Mo, screen.Txt_MoMin}, {"0,00", "0,00"})
+        Assert.Empty(Click(screen.Btt_calcular))
+        Assert.Equal("1,000", screen.txt_fmMo.Text)
     End Sub
 
     <Fact>
@@ -73,6 +77,10 @@ Public Class Form4Tests
         Assert.StartsWith("Existe campos em branco!", Assert.Single(messages.Distinct()))
         Assert.All(Hardness(), Sub(box) Assert.Equal("", box.Text))
         Assert.Equal("", screen.txt_pol.Text)
+        ' A lone comma, which the key filter lets through, is no number either.
+        TypeComposition()
+        screen.Txt_SiMin.Text = ","
+        Assert.StartsWith("Existe campos em branco!", Assert.Single(Click(screen.Btt_calcular).Distinct()))
     End Sub
 
     <Fact>
@@ -87,6 +95,15 @@ Public Class Form4Tests
         screen.txt_C.Text = "0,95"
         Assert.Contains("Carbono(C) não deve ultrapassar o limite de 0,01% á 0,90%", Click(screen.Btt_calcular).First())
         Assert.Equal("", screen.txt_C.Text)
+        ' A minimum above 0,90% or a maximum below 0,01% is answered and emptied in its own pass.
+        screen.txt_C.Text = "0,40"
+        screen.Txt_Cmin.Text = "0,95"
+        Assert.Contains("Carbono(C) não deve ultrapassar o limite de 0,01% á 0,90%", Click(screen.Btt_calcular).First())
+        Assert.Equal("", screen.Txt_Cmin.Text)
+        screen.Txt_Cmin.Text = "0,38"
+        screen.Txt_CMax.Text = "0,005"
+        Assert.Contains("Carbono(C) Maxima", Click(screen.Btt_calcular).First())
+        Assert.Equal("", screen.Txt_CMax.Text)
     End Sub
 
     <Fact>
@@ -183,6 +200,9 @@ Public Class Form4Tests
         Assert.Empty(comparison.Chart1.Series)
 
         Type(measured, {"57", "56,5", "55", "54", "52", "50", "48,5", "47", "44", "42", "40", "38,5", "37", "36", "35"})
+        comparison.txt_esp5.Text = ","
+        Assert.StartsWith("Não existem indices de dureza", Assert.Single(Click(comparison.Button1)))
+        comparison.txt_esp5.Text = "50"
         Assert.Empty(Click(comparison.Button1))
         Dim curves As Series() = comparison.Chart1.Series.ToArray()
         Assert.Equal({"Curva de Temperabilidade Jominy Teórica", "Curva de Temperabilidade Jominy Prática"}, curves.Select(Function(curve) curve.Name))
