@@ -17,21 +17,22 @@ Partial Public Class Form6
         ' These Decimal locals hold the two curve values that are averaged in the FB transition
         ' bands of the nominal pass. They start at 0 on every click.
         Dim au, av, bd, be, bm, bn, bv, bw, ce, cf, cn, co, cw, cx, df, dg As Decimal
-        ' The nominal pass needs all 27 boxes to be filled. If any box is blank, this pass is
-        ' skipped with a message, but the Min and Max passes further down still run. Only
-        ' emptiness is screened here. CDbl raises InvalidCastException on text it cannot read as a
-        ' number, and it parses with the current culture's decimal separator, so a comma or a
-        ' point is accepted according to the machine's settings.
-        If txt_C.Text = "" Or txt_Si.Text = "" Or txt_Mg.Text = "" Or txt_Ni.Text = "" Or txt_Cr.Text = "" Or txt_Mo.Text = "" Or txt_Cu.Text = "" Or txt_V.Text = "" Or txt_Zr.Text = "" Or Txt_Cmin.Text = "" Or Txt_SiMin.Text = "" Or Txt_MgMin.Text = "" Or Txt_NiMin.Text = "" Or Txt_CrMin.Text = "" Or Txt_MoMin.Text = "" Or Txt_CuMin.Text = "" Or Txt_VMin.Text = "" Or Txt_ZrMin.Text = "" Or Txt_CMax.Text = "" Or Txt_SiMax.Text = "" Or Txt_MgMax.Text = "" Or Txt_NiMax.Text = "" Or Txt_CrMax.Text = "" Or Txt_MoMax.Text = "" Or Txt_CuMax.Text = "" Or Txt_VMax.Text = "" Or Txt_ZrMax.Text = "" Then
+        ' The nominal pass needs all 27 boxes to hold numbers. If any box is blank or holds no
+        ' number, such as a lone comma, this pass is skipped with a message, but the Min and Max
+        ' passes further down still run. CDbl would raise InvalidCastException on such text, and
+        ' it parses with the current culture's decimal separator, so a comma or a point is
+        ' accepted according to the machine's settings.
+        If Not IsNumeric(txt_C.Text) Or Not IsNumeric(txt_Si.Text) Or Not IsNumeric(txt_Mg.Text) Or Not IsNumeric(txt_Ni.Text) Or Not IsNumeric(txt_Cr.Text) Or Not IsNumeric(txt_Mo.Text) Or Not IsNumeric(txt_Cu.Text) Or Not IsNumeric(txt_V.Text) Or Not IsNumeric(txt_Zr.Text) Or Not IsNumeric(Txt_Cmin.Text) Or Not IsNumeric(Txt_SiMin.Text) Or Not IsNumeric(Txt_MgMin.Text) Or Not IsNumeric(Txt_NiMin.Text) Or Not IsNumeric(Txt_CrMin.Text) Or Not IsNumeric(Txt_MoMin.Text) Or Not IsNumeric(Txt_CuMin.Text) Or Not IsNumeric(Txt_VMin.Text) Or Not IsNumeric(Txt_ZrMin.Text) Or Not IsNumeric(Txt_CMax.Text) Or Not IsNumeric(Txt_SiMax.Text) Or Not IsNumeric(Txt_MgMax.Text) Or Not IsNumeric(Txt_NiMax.Text) Or Not IsNumeric(Txt_CrMax.Text) Or Not IsNumeric(Txt_MoMax.Text) Or Not IsNumeric(Txt_CuMax.Text) Or Not IsNumeric(Txt_VMax.Text) Or Not IsNumeric(Txt_ZrMax.Text) Then
             MsgBox("Existe campos em branco! Por favor preencher os dados corretamente!")
             ' Focus goes back to the first nominal box so the user can start filling in again.
             txt_C.Focus()
         Else
             ' These pair checks test only the Min box against the lower limit and only the Max box
-            ' against the upper limit. A failure clears both boxes. Execution does not stop, and
+            ' against the upper limit, but for carbon, whose Min box the Min pass's FB chain reads
+            ' again, so it is held to 0.90 too. A failure clears both boxes. Execution does not stop, and
             ' the cleared Min box is later caught by the Min pass blank test. When several checks
             ' fail, each one shows its own message box, and focus ends on the last box cleared.
-            If CDbl(Txt_Cmin.Text) < 0.01 Or CDbl(Txt_CMax.Text) > 0.9 Then
+            If CDbl(Txt_Cmin.Text) < 0.01 Or CDbl(Txt_Cmin.Text) > 0.9 Or CDbl(Txt_CMax.Text) > 0.9 Then
                 MsgBox("ERRO! Conforme a Norma ASTM A255-10, a porcentagem de Carbono(C) Minima e Máxima não devem " & vbCrLf & "                        ultrapassar seus limites de 0,01% á 0,90% respectivamente!")
                 Txt_Cmin.Text = ""
                 Txt_CMax.Text = ""
@@ -193,7 +194,7 @@ Partial Public Class Form6
                     fmmg = 3.3333 * permg + 1.0
                     txt_fmMg.Text = fmmg
                     txt_fmMg.Text = String.Format("{0:N3}", fmmg)
-                ElseIf 1.20 < permg < 1.95 Then
+                ElseIf permg > 1.20 And permg <= 1.95 Then
                     fmmg = 5.1 * permg - 1.12
                     txt_fmMg.Text = fmmg
                     txt_fmMg.Text = String.Format("{0:N3}", fmmg)
@@ -347,7 +348,7 @@ Partial Public Class Form6
                     End If
                     If CDbl(txt_C.Text) <= 0.77 Then
                         be = 10.542 - 80.631 * perc + 320.36 * (perc * perc) - 653.01 * (perc * perc * perc) + 655.52 * (perc * perc * perc * perc) - 257.51 * (perc * perc * perc * perc * perc)
-                    ElseIf CDbl(txt_C.Text) > 0.85 Then
+                    ElseIf CDbl(txt_C.Text) > 0.77 Then
                         be = 1
                     End If
                     FB = (bd + be) / 2
@@ -644,16 +645,17 @@ Partial Public Class Form6
         '-------------------------------------------------------------------------------------------------------------------------------------------------------------------
         'Origem para Grao 32
         Dim fh, fi, fq, fr, fz, ga, gi, gj, gr, gs, ha, hb, hj, hk, hs, ht As Decimal
-        ' The Min pass starts whether or not the nominal pass ran. This blank test covers the nine
-        ' Min boxes and the nine Max boxes that its pair checks read.
-        If Txt_Cmin.Text = "" Or Txt_SiMin.Text = "" Or Txt_MgMin.Text = "" Or Txt_NiMin.Text = "" Or Txt_CrMin.Text = "" Or Txt_MoMin.Text = "" Or Txt_CuMin.Text = "" Or Txt_VMin.Text = "" Or Txt_ZrMin.Text = "" Or Txt_CMax.Text = "" Or Txt_SiMax.Text = "" Or Txt_MgMax.Text = "" Or Txt_NiMax.Text = "" Or Txt_CrMax.Text = "" Or Txt_MoMax.Text = "" Or Txt_CuMax.Text = "" Or Txt_VMax.Text = "" Or Txt_ZrMax.Text = "" Then
+        ' The Min pass starts whether or not the nominal pass ran. This test for blank or
+        ' non-numeric boxes covers the nine Min boxes and the nine Max boxes that its pair checks
+        ' read.
+        If Not IsNumeric(Txt_Cmin.Text) Or Not IsNumeric(Txt_SiMin.Text) Or Not IsNumeric(Txt_MgMin.Text) Or Not IsNumeric(Txt_NiMin.Text) Or Not IsNumeric(Txt_CrMin.Text) Or Not IsNumeric(Txt_MoMin.Text) Or Not IsNumeric(Txt_CuMin.Text) Or Not IsNumeric(Txt_VMin.Text) Or Not IsNumeric(Txt_ZrMin.Text) Or Not IsNumeric(Txt_CMax.Text) Or Not IsNumeric(Txt_SiMax.Text) Or Not IsNumeric(Txt_MgMax.Text) Or Not IsNumeric(Txt_NiMax.Text) Or Not IsNumeric(Txt_CrMax.Text) Or Not IsNumeric(Txt_MoMax.Text) Or Not IsNumeric(Txt_CuMax.Text) Or Not IsNumeric(Txt_VMax.Text) Or Not IsNumeric(Txt_ZrMax.Text) Then
             MsgBox("Existe campos em branco! Por favor preencher os dados corretamente!")
             Txt_Cmin.Focus()
         Else
             ' The pair checks are repeated so that they also apply when the nominal pass was
             ' skipped for a blank box. A pair already rejected in the nominal pass was cleared
             ' there and stops at the blank test above.
-            If CDbl(Txt_Cmin.Text) < 0.01 Or CDbl(Txt_CMax.Text) > 0.9 Then
+            If CDbl(Txt_Cmin.Text) < 0.01 Or CDbl(Txt_Cmin.Text) > 0.9 Or CDbl(Txt_CMax.Text) > 0.9 Then
                 MsgBox("ERRO! Conforme a Norma ASTM A255-10, a porcentagem de Carbono(C) Minima e Máxima não devem " & vbCrLf & "                        ultrapassar seus limites de 0,01% á 0,90% respectivamente!")
                 Txt_Cmin.Text = ""
                 Txt_CMax.Text = ""
@@ -708,9 +710,10 @@ Partial Public Class Form6
                 Txt_ZrMin.Focus()
             End If
 
-            ' This gate tests the nominal boxes, not the Min boxes. Min results are computed only
-            ' when the nominal composition is also filled in.
-            If txt_C.Text <> "" And txt_Si.Text <> "" And txt_Mg.Text <> "" And txt_Ni.Text <> "" And txt_Cr.Text <> "" And txt_Mo.Text <> "" And txt_Cu.Text <> "" And txt_V.Text <> "" And txt_Zr.Text <> "" Then
+            ' This gate tests the nominal boxes and the Min boxes that the pair checks above may
+            ' have emptied. Min results are computed only when the nominal composition is also
+            ' filled in.
+            If txt_C.Text <> "" And txt_Si.Text <> "" And txt_Mg.Text <> "" And txt_Ni.Text <> "" And txt_Cr.Text <> "" And txt_Mo.Text <> "" And txt_Cu.Text <> "" And txt_V.Text <> "" And txt_Zr.Text <> "" And Txt_Cmin.Text <> "" And Txt_SiMin.Text <> "" And Txt_MgMin.Text <> "" And Txt_NiMin.Text <> "" And Txt_CrMin.Text <> "" And Txt_MoMin.Text <> "" And Txt_CuMin.Text <> "" And Txt_VMin.Text <> "" And Txt_ZrMin.Text <> "" Then
 
                 'Origem para os não para Grao 32
                 'Minimo
@@ -745,7 +748,7 @@ Partial Public Class Form6
 
                 If permgMin <= 1.20 Then
                     fmmgMin = 3.3333 * permgMin + 1.0
-                ElseIf 1.20 < permgMin < 1.95 Then
+                ElseIf permgMin > 1.20 And permgMin <= 1.95 Then
                     fmmgMin = 5.1 * permgMin - 1.12
                 Else
                     MsgBox("ERRO! Conforme a Norma ASTM A255-10, a porcentagem de Manganês(Mg) não deve ultrapassar o limite de 0,01% á 1,95%!")
@@ -847,7 +850,7 @@ Partial Public Class Form6
                     End If
                     If CDbl(Txt_Cmin.Text) <= 0.77 Then
                         fr = 10.542 - 80.631 * percMin + 320.36 * (percMin * percMin) - 653.01 * (percMin * percMin * percMin) + 655.52 * (percMin * percMin * percMin * percMin) - 257.51 * (percMin * percMin * percMin * percMin * percMin)
-                    ElseIf CDbl(Txt_Cmin.Text) > 0.85 Then
+                    ElseIf CDbl(Txt_Cmin.Text) > 0.77 Then
                         fr = 1
                     End If
                     FBMin = (fq + fr) / 2
@@ -961,7 +964,7 @@ Partial Public Class Form6
                 ' The per*Min members are loaded again from their boxes. Only percMin enters
                 ' inicialMin and martMin, using the same fits as the nominal inicial and mart.
                 ' Example: 0.01 carbon gives inicialMin ≈ 33.60.
-                If txt_C.Text <> "" And txt_Si.Text <> "" And txt_Mg.Text <> "" And txt_Ni.Text <> "" And txt_Cr.Text <> "" And txt_Mo.Text <> "" And txt_Cu.Text <> "" And txt_V.Text <> "" And txt_Zr.Text <> "" Then
+                If Txt_Cmin.Text <> "" And Txt_SiMin.Text <> "" And Txt_MgMin.Text <> "" And Txt_NiMin.Text <> "" And Txt_CrMin.Text <> "" And Txt_MoMin.Text <> "" And Txt_CuMin.Text <> "" And Txt_VMin.Text <> "" And Txt_ZrMin.Text <> "" Then
 
                     'origem coeficientes Padronizado
                     percMin = Txt_Cmin.Text
@@ -1078,8 +1081,9 @@ Partial Public Class Form6
 
         Dim kd, ke, km, kn, kv, kw, le, lf, ln, lo, lw, lx, mf, mg, mp, mq As Decimal
         ' The Max pass runs after the Min pass whatever the outcome of the first two passes. This
-        ' blank test covers the nine Max boxes and the nine nominal boxes that its checks read.
-        If Txt_CMax.Text = "" Or Txt_SiMax.Text = "" Or Txt_MgMax.Text = "" Or Txt_NiMax.Text = "" Or Txt_CrMax.Text = "" Or Txt_MoMax.Text = "" Or Txt_CuMax.Text = "" Or Txt_VMax.Text = "" Or Txt_ZrMax.Text = "" Or txt_C.Text = "" Or txt_Si.Text = "" Or txt_Mg.Text = "" Or txt_Ni.Text = "" Or txt_Cr.Text = "" Or txt_Mo.Text = "" Or txt_Cu.Text = "" Or txt_V.Text = "" Or txt_Zr.Text = "" Then
+        ' test for blank or non-numeric boxes covers the nine Max boxes and the nine nominal boxes
+        ' that its checks read.
+        If Not IsNumeric(Txt_CMax.Text) Or Not IsNumeric(Txt_SiMax.Text) Or Not IsNumeric(Txt_MgMax.Text) Or Not IsNumeric(Txt_NiMax.Text) Or Not IsNumeric(Txt_CrMax.Text) Or Not IsNumeric(Txt_MoMax.Text) Or Not IsNumeric(Txt_CuMax.Text) Or Not IsNumeric(Txt_VMax.Text) Or Not IsNumeric(Txt_ZrMax.Text) Or Not IsNumeric(txt_C.Text) Or Not IsNumeric(txt_Si.Text) Or Not IsNumeric(txt_Mg.Text) Or Not IsNumeric(txt_Ni.Text) Or Not IsNumeric(txt_Cr.Text) Or Not IsNumeric(txt_Mo.Text) Or Not IsNumeric(txt_Cu.Text) Or Not IsNumeric(txt_V.Text) Or Not IsNumeric(txt_Zr.Text) Then
             MsgBox("Existe campos em branco! Por favor preencher os dados corretamente!")
             txt_C.Focus()
         Else
@@ -1179,9 +1183,9 @@ Partial Public Class Form6
                 txt_Zr.Focus()
             End If
 
-            ' Like the Min pass, this gate depends on the nominal boxes being filled, not the Max
-            ' boxes.
-            If txt_C.Text <> "" And txt_Si.Text <> "" And txt_Mg.Text <> "" And txt_Ni.Text <> "" And txt_Cr.Text <> "" And txt_Mo.Text <> "" And txt_Cu.Text <> "" And txt_V.Text <> "" And txt_Zr.Text <> "" Then
+            ' Like the Min pass, this gate depends on the nominal boxes being filled, and on the
+            ' Max boxes that the checks above may have emptied.
+            If txt_C.Text <> "" And txt_Si.Text <> "" And txt_Mg.Text <> "" And txt_Ni.Text <> "" And txt_Cr.Text <> "" And txt_Mo.Text <> "" And txt_Cu.Text <> "" And txt_V.Text <> "" And txt_Zr.Text <> "" And Txt_CMax.Text <> "" And Txt_SiMax.Text <> "" And Txt_MgMax.Text <> "" And Txt_NiMax.Text <> "" And Txt_CrMax.Text <> "" And Txt_MoMax.Text <> "" And Txt_CuMax.Text <> "" And Txt_VMax.Text <> "" And Txt_ZrMax.Text <> "" Then
                 'origem coeficientes Padronizado
                 'Máximo
 
@@ -1217,7 +1221,7 @@ Partial Public Class Form6
 
                 If permgMax <= 1.20 Then
                     fmmgMax = 3.3333 * permgMax + 1.0
-                ElseIf 1.20 < permgMax < 1.95 Then
+                ElseIf permgMax > 1.20 And permgMax <= 1.95 Then
                     fmmgMax = 5.1 * permgMax - 1.12
                 Else
                     MsgBox("ERRO! Conforme a Norma ASTM A255-10, a porcentagem de Manganês(Mg) não deve ultrapassar o limite de 0,01% á 1,95%!")
@@ -1319,7 +1323,7 @@ Partial Public Class Form6
                     End If
                     If CDbl(Txt_CMax.Text) <= 0.77 Then
                         kn = 10.542 - 80.631 * percMax + 320.36 * (percMax * percMax) - 653.01 * (percMax * percMax * percMax) + 655.52 * (percMax * percMax * percMax * percMax) - 257.51 * (percMax * percMax * percMax * percMax * percMax)
-                    ElseIf CDbl(Txt_CMax.Text) > 0.85 Then
+                    ElseIf CDbl(Txt_CMax.Text) > 0.77 Then
                         kn = 1
                     End If
                     FBMax = (km + kn) / 2

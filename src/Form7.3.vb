@@ -35,8 +35,8 @@ Partial Public Class Form7
 
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
         Dim dima As Decimal
-        ' Only empty text is skipped; any other text goes straight to conversion.
-        If Txt_dimart.Text <> "" Then
+        ' Nothing is worked out unless the distance and Form6's diameter before boron are numbers.
+        If IsNumeric(Txt_dimart.Text) And IsNumeric(Form6.txt_fant.Text) Then
             ' The conversion follows the current culture, so the comma the key filter lets through
             ' is read as the decimal mark only where the culture uses a comma.
             dima = Txt_dimart.Text

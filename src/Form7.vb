@@ -28,9 +28,9 @@ Partial Public Class Form7
 
 
         Chart1.Series.Clear()
-        ' Only four specimen boxes are checked here. If any other box is empty or not a number,
-        ' converting its Text to Decimal throws and the chart is left cleared.
-        If Not (txt_esp00.Text = "") And Not (txt_esp1.Text = "") And Not (txt_esp2.Text = "") And Not (txt_esp12.Text = "") Then
+        ' Every box below is converted to Decimal, so each must hold a number: an empty box or a
+        ' lone comma would make its conversion throw.
+        If Array.TrueForAll({txt_00, txt_1, txt_2, txt_3, txt_4, txt_5, txt_6, txt_7, txt_8, txt_9, txt_10, txt_11, txt_12, txt_13, txt_14, txt_esp00, txt_esp1, txt_esp2, txt_esp3, txt_esp4, txt_esp5, txt_esp6, txt_esp7, txt_esp8, txt_esp9, txt_esp10, txt_esp11, txt_esp12, txt_esp13, txt_esp14}, Function(box) IsNumeric(box.Text)) Then
 
             ' The Text-to-Decimal conversion uses the current culture, so the decimal separator
             ' the user types must match the locale. For example, "45,5" reads as 45.5 under a

@@ -64,6 +64,10 @@ Public Class Form6Tests
         Assert.StartsWith("Existe campos em branco!", Assert.Single(messages.Distinct()))
         Assert.All(Hardness(), Sub(box) Assert.Equal("", box.Text))
         Assert.Equal("", screen.txt_pol.Text)
+        ' A lone comma, which the key filter lets through, is no number either.
+        screen.txt_Zr.Text = "0,00"
+        screen.Txt_SiMax.Text = ","
+        Assert.StartsWith("Existe campos em branco!", Assert.Single(Click(screen.Btt_calcular).Distinct()))
     End Sub
 
     <Fact>
@@ -77,6 +81,34 @@ Public Class Form6Tests
         screen.txt_C.Text = "0,95"
         Assert.Contains("Carbono(C) não deve ultrapassar o limite de 0,01% á 0,90%", Click(screen.Btt_calcular).First())
         Assert.Equal("", screen.txt_C.Text)
+        ' Minimum carbon above 0,90%, minimum silicon above 2,00% and maximum carbon below 0,01%.
+        Calculate()
+        screen.Txt_Cmin.Text = "0,95"
+        Assert.Contains("Carbono(C) Minima e Máxima", Click(screen.Btt_calcular).First())
+        Assert.Equal({"", ""}, Texts({screen.Txt_Cmin, screen.Txt_CMax}))
+        Calculate()
+        screen.Txt_SiMin.Text = "2,50"
+        Assert.Contains("Silicio(Si) não deve ultrapassar o limite de 0,01% á 2,00%", Click(screen.Btt_calcular).First())
+        Assert.Equal("", screen.Txt_SiMin.Text)
+        Calculate()
+        screen.Txt_CMax.Text = "0,005"
+        Assert.Contains("Carbono(C)Maxima", Click(screen.Btt_calcular).First())
+        Assert.Equal("", screen.Txt_CMax.Text)
+    End Sub
+
+    <Fact>
+    Public Sub BoronFactorFrom7_5To8_5AveragesItsTwoCurvesAbove077PercentCarbon()
+        ' FT = 6,53 (1,50% Mn) × 1,175 × 1,004 × 1,022 × 1,030 = 8,10. At 0,80% C the 10,542 curve
+        ' counts as 1, so FB = (1,119 + 1) / 2, in the nominal, Min and Max passes alike.
+        For Each row As TextBox() In Composition()
+            Type(row, {"0,80", "0,25", "1,50", "0,01", "0,01", "0,01", "0,00", "0,00", "0,00", "0,002"})
+        Next
+        Assert.Empty(Click(screen.Btt_calcular))
+        Assert.Equal("1,06", screen.Txt_fmBo.Text)
+        Click(screen.Btt_grafico)
+        For Each curve As Series In Curves()
+            Assert.All(Values(curve).Zip(Numbers(Hardness()), Function(point, calculated) point - calculated), Sub(difference) Assert.InRange(difference, -0.1, 0.1))
+        Next
     End Sub
 
     <Fact>

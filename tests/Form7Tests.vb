@@ -60,6 +60,14 @@ Public Class Form7Tests
     Public Sub GerarGraficoWithoutReadingsWarns()
         Assert.StartsWith("Não existem indices de dureza", Assert.Single(Click(screen.Button1)))
         Assert.Empty(screen.Chart1.Series)
+        ' Every reading is needed, and a lone comma is no reading.
+        TypeReadings()
+        screen.txt_esp3.Text = ""
+        Assert.StartsWith("Não existem indices de dureza", Assert.Single(Click(screen.Button1)))
+        screen.txt_esp3.Text = "30"
+        screen.txt_esp5.Text = ","
+        Assert.StartsWith("Não existem indices de dureza", Assert.Single(Click(screen.Button1)))
+        Assert.Empty(screen.Chart1.Series)
     End Sub
 
     <Fact>
@@ -111,6 +119,14 @@ Public Class Form7Tests
         Assert.Equal("3,541", screen.txt_FBreal.Text)
         screen.Txt_dimart.Text = ""
         screen.txt_FBreal.Text = ""
+        Assert.Empty(Click(screen.Button5))
+        Assert.Equal("", screen.txt_FBreal.Text)
+        screen.Txt_dimart.Text = ","
+        Assert.Empty(Click(screen.Button5))
+        Assert.Equal("", screen.txt_FBreal.Text)
+        ' Once Form6 is closed there is no diameter before boron to divide by.
+        Click(boron.Btt_voltar)
+        screen.Txt_dimart.Text = "10"
         Assert.Empty(Click(screen.Button5))
         Assert.Equal("", screen.txt_FBreal.Text)
     End Sub
