@@ -1,6 +1,7 @@
-' Stand-in for the part of the iTextSharp 5 API that the program's reports call (Form4.5.vb,
-' Form6.6.vb, Form7.2.vb). The package iTextSharp is not served here; each class below wraps the
-' matching object of iTextSharp.LGPLv2.Core, reached at run time by name, which writes the PDF.
+' Stand-in for the part of the iTextSharp 5 API that the program's reports call
+' (Form4.Report.vb, Form6.Report.vb, Form7.Report.vb). The package iTextSharp is not served here;
+' each class below wraps the matching object of iTextSharp.LGPLv2.Core, reached at run time by
+' name, which writes the PDF.
 Imports System.Drawing.Imaging
 Imports System.IO
 Imports System.Reflection
