@@ -15,8 +15,9 @@ Partial Public Class Form6
     ''' </summary>
     Private Sub Btt_calcular_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btt_calcular.Click
         ' These Decimal locals hold the two curve values that are averaged in the FB transition
-        ' bands of the nominal pass. They start at 0 on every click.
-        Dim au, av, bd, be, bm, bn, bv, bw, ce, cf, cn, co, cw, cx, df, dg As Decimal
+        ' bands of the nominal pass: faixaNCurvaK is curve K, of the nine listed before the FB
+        ' chain, in the N-th band between two single-curve bands. They start at 0 on every click.
+        Dim faixa1Curva1, faixa1Curva2, faixa2Curva2, faixa2Curva3, faixa3Curva3, faixa3Curva4, faixa4Curva4, faixa4Curva5, faixa5Curva5, faixa5Curva6, faixa6Curva6, faixa6Curva7, faixa7Curva7, faixa7Curva8, faixa8Curva8, faixa8Curva9 As Decimal
         ' The nominal pass needs all 27 boxes to hold numbers. If any box is blank or holds no
         ' number, such as a lone comma, this pass is skipped with a message, but the Min and Max
         ' passes further down still run. CDbl would raise InvalidCastException on such text, and
@@ -322,132 +323,132 @@ Partial Public Class Form6
                     FB = 1
                 ElseIf FT > 5.5 And FT < 6.5 Then
                     If CDbl(txt_C.Text) <= 0.85 Then
-                        au = 13.121 - 101.16 * perc + 383.76 * (perc * perc) - 729.9 * (perc * perc * perc) + 675.13 * (perc * perc * perc * perc) - 242.44 * (perc * perc * perc * perc * perc)
+                        faixa1Curva1 = 13.121 - 101.16 * perc + 383.76 * (perc * perc) - 729.9 * (perc * perc * perc) + 675.13 * (perc * perc * perc * perc) - 242.44 * (perc * perc * perc * perc * perc)
                     ElseIf CDbl(txt_C.Text) > 0.85 Then
-                        au = 1
+                        faixa1Curva1 = 1
                     End If
                     If CDbl(txt_C.Text) <= 0.81 Then
-                        av = 10.318 - 70.135 * perc + 248.92 * (perc * perc) - 454.75 * (perc * perc * perc) + 411.2 * (perc * perc * perc * perc) - 146.47 * (perc * perc * perc * perc * perc)
+                        faixa1Curva2 = 10.318 - 70.135 * perc + 248.92 * (perc * perc) - 454.75 * (perc * perc * perc) + 411.2 * (perc * perc * perc * perc) - 146.47 * (perc * perc * perc * perc * perc)
                     ElseIf CDbl(txt_C.Text) > 0.81 Then
-                        av = 1
+                        faixa1Curva2 = 1
                     End If
                     ' Averaging in a transition band. Example at 0.40 carbon and FT = 6.0: the
                     ' first curve gives 2.146 and the 10.318 curve gives 2.014, so FB = (2.146 +
                     ' 2.014) / 2 ≈ 2.08. A curve whose carbon limit is exceeded enters the average
                     ' as 1.
-                    FB = (au + av) / 2
+                    FB = (faixa1Curva1 + faixa1Curva2) / 2
                 ElseIf FT >= 6.5 And FT < 7.5 And CDbl(txt_C.Text) <= 0.81 Then
                     FB = 10.318 - 70.135 * perc + 248.92 * (perc * perc) - 454.75 * (perc * perc * perc) + 411.2 * (perc * perc * perc * perc) - 146.47 * (perc * perc * perc * perc * perc)
                 ElseIf FT > 6.5 And FT < 8.5 And CDbl(txt_C.Text) > 0.81 Then
                     FB = 1
                 ElseIf FT >= 7.5 And FT < 8.5 Then
                     If CDbl(txt_C.Text) <= 0.81 Then
-                        bd = 10.318 - 70.135 * perc + 248.92 * (perc * perc) - 454.75 * (perc * perc * perc) + 411.2 * (perc * perc * perc * perc) - 146.47 * (perc * perc * perc * perc * perc)
+                        faixa2Curva2 = 10.318 - 70.135 * perc + 248.92 * (perc * perc) - 454.75 * (perc * perc * perc) + 411.2 * (perc * perc * perc * perc) - 146.47 * (perc * perc * perc * perc * perc)
                     ElseIf CDbl(txt_C.Text) > 0.77 Then
-                        bd = 1
+                        faixa2Curva2 = 1
                     End If
                     If CDbl(txt_C.Text) <= 0.77 Then
-                        be = 10.542 - 80.631 * perc + 320.36 * (perc * perc) - 653.01 * (perc * perc * perc) + 655.52 * (perc * perc * perc * perc) - 257.51 * (perc * perc * perc * perc * perc)
+                        faixa2Curva3 = 10.542 - 80.631 * perc + 320.36 * (perc * perc) - 653.01 * (perc * perc * perc) + 655.52 * (perc * perc * perc * perc) - 257.51 * (perc * perc * perc * perc * perc)
                     ElseIf CDbl(txt_C.Text) > 0.77 Then
-                        be = 1
+                        faixa2Curva3 = 1
                     End If
-                    FB = (bd + be) / 2
+                    FB = (faixa2Curva2 + faixa2Curva3) / 2
                 ElseIf FT >= 8.5 And FT < 9.5 And CDbl(txt_C.Text) <= 0.77 Then
                     FB = 10.542 - 80.631 * perc + 320.36 * (perc * perc) - 653.01 * (perc * perc * perc) + 655.52 * (perc * perc * perc * perc) - 257.51 * (perc * perc * perc * perc * perc)
                 ElseIf FT > 8.5 And FT < 9.5 And CDbl(txt_C.Text) > 0.77 Then
                     FB = 1
                 ElseIf FT >= 9.5 And FT < 10.5 Then
                     If CDbl(txt_C.Text) <= 0.77 Then
-                        bm = 10.542 - 80.631 * perc + 320.36 * (perc * perc) - 653.01 * (perc * perc * perc) + 655.52 * (perc * perc * perc * perc) - 257.51 * (perc * perc * perc * perc * perc)
+                        faixa3Curva3 = 10.542 - 80.631 * perc + 320.36 * (perc * perc) - 653.01 * (perc * perc * perc) + 655.52 * (perc * perc * perc * perc) - 257.51 * (perc * perc * perc * perc * perc)
                     ElseIf CDbl(txt_C.Text) > 0.77 Then
-                        bm = 1
+                        faixa3Curva3 = 1
                     End If
                     If CDbl(txt_C.Text) <= 0.73 Then
-                        bn = 9.034 - 64.879 * perc + 252.92 * (perc * perc) - 515.53 * (perc * perc * perc) + 522.33 * (perc * perc * perc * perc) - 208.46 * (perc * perc * perc * perc * perc)
+                        faixa3Curva4 = 9.034 - 64.879 * perc + 252.92 * (perc * perc) - 515.53 * (perc * perc * perc) + 522.33 * (perc * perc * perc * perc) - 208.46 * (perc * perc * perc * perc * perc)
                     ElseIf CDbl(txt_C.Text) > 0.73 Then
-                        bn = 1
+                        faixa3Curva4 = 1
                     End If
-                    FB = (bm + bn) / 2
+                    FB = (faixa3Curva3 + faixa3Curva4) / 2
                 ElseIf FT >= 10.5 And FT < 11.5 And CDbl(txt_C.Text) <= 0.73 Then
                     FB = 9.034 - 64.879 * perc + 252.92 * (perc * perc) - 515.53 * (perc * perc * perc) + 522.33 * (perc * perc * perc * perc) - 208.46 * (perc * perc * perc * perc * perc)
                 ElseIf FT >= 10.5 And FT < 11.5 And CDbl(txt_C.Text) > 0.73 Then
                     FB = 1
                 ElseIf FT >= 11.5 And FT < 12.5 Then
                     If CDbl(txt_C.Text) <= 0.73 Then
-                        bv = 9.034 - 64.879 * perc + 252.92 * (perc * perc) - 515.53 * (perc * perc * perc) + 522.33 * (perc * perc * perc * perc) - 208.46 * (perc * perc * perc * perc * perc)
+                        faixa4Curva4 = 9.034 - 64.879 * perc + 252.92 * (perc * perc) - 515.53 * (perc * perc * perc) + 522.33 * (perc * perc * perc * perc) - 208.46 * (perc * perc * perc * perc * perc)
                     ElseIf CDbl(txt_C.Text) > 0.73 Then
-                        bv = 1
+                        faixa4Curva4 = 1
                     End If
                     If CDbl(txt_C.Text) <= 0.67 Then
-                        bw = 8.0941 - 55.906 * perc + 219.38 * (perc * perc) - 466.23 * (perc * perc * perc) + 504.97 * (perc * perc * perc * perc) - 219.45 * (perc * perc * perc * perc * perc)
+                        faixa4Curva5 = 8.0941 - 55.906 * perc + 219.38 * (perc * perc) - 466.23 * (perc * perc * perc) + 504.97 * (perc * perc * perc * perc) - 219.45 * (perc * perc * perc * perc * perc)
                     ElseIf CDbl(txt_C.Text) > 0.67 Then
-                        bw = 1
+                        faixa4Curva5 = 1
                     End If
-                    FB = (bv + bw) / 2
+                    FB = (faixa4Curva4 + faixa4Curva5) / 2
                 ElseIf FT >= 12.5 And FT < 13.5 And CDbl(txt_C.Text) <= 0.67 Then
                     FB = 8.0941 - 55.906 * perc + 219.38 * (perc * perc) - 466.23 * (perc * perc * perc) + 504.97 * (perc * perc * perc * perc) - 219.45 * (perc * perc * perc * perc * perc)
                 ElseIf FT >= 12.5 And FT < 13.5 And CDbl(txt_C.Text) > 0.67 Then
                     FB = 1
                 ElseIf FT >= 13.5 And FT < 14.5 Then
                     If CDbl(txt_C.Text) <= 0.67 Then
-                        ce = 8.0941 - 55.906 * perc + 219.38 * (perc * perc) - 466.23 * (perc * perc * perc) + 504.97 * (perc * perc * perc * perc) - 219.45 * (perc * perc * perc * perc * perc)
+                        faixa5Curva5 = 8.0941 - 55.906 * perc + 219.38 * (perc * perc) - 466.23 * (perc * perc * perc) + 504.97 * (perc * perc * perc * perc) - 219.45 * (perc * perc * perc * perc * perc)
                     ElseIf CDbl(txt_C.Text) > 0.67 Then
-                        ce = 1
+                        faixa5Curva5 = 1
                     End If
                     If CDbl(txt_C.Text) <= 0.63 Then
-                        cf = 9.0484 - 77.438 * perc + 362.81 * (perc * perc) - 895.73 * (perc * perc * perc) + 1101.9 * (perc * perc * perc * perc) - 532.49 * (perc * perc * perc * perc * perc)
+                        faixa5Curva6 = 9.0484 - 77.438 * perc + 362.81 * (perc * perc) - 895.73 * (perc * perc * perc) + 1101.9 * (perc * perc * perc * perc) - 532.49 * (perc * perc * perc * perc * perc)
                     ElseIf CDbl(txt_C.Text) > 0.63 Then
-                        cf = 1
+                        faixa5Curva6 = 1
                     End If
-                    FB = (ce + cf) / 2
+                    FB = (faixa5Curva5 + faixa5Curva6) / 2
                 ElseIf FT >= 14.5 And FT < 15.5 And CDbl(txt_C.Text) <= 0.63 Then
                     FB = 9.0484 - 77.438 * perc + 362.81 * (perc * perc) - 895.73 * (perc * perc * perc) + 1101.9 * (perc * perc * perc * perc) - 532.49 * (perc * perc * perc * perc * perc)
                 ElseIf FT >= 14.5 And FT < 15.5 And CDbl(txt_C.Text) > 0.63 Then
                     FB = 1
                 ElseIf FT >= 15.5 And FT < 17.5 Then
                     If CDbl(txt_C.Text) <= 0.63 Then
-                        cn = 9.0484 - 77.438 * perc + 362.81 * (perc * perc) - 895.73 * (perc * perc * perc) + 1101.9 * (perc * perc * perc * perc) - 532.49 * (perc * perc * perc * perc * perc)
+                        faixa6Curva6 = 9.0484 - 77.438 * perc + 362.81 * (perc * perc) - 895.73 * (perc * perc * perc) + 1101.9 * (perc * perc * perc * perc) - 532.49 * (perc * perc * perc * perc * perc)
                     ElseIf CDbl(txt_C.Text) > 0.63 Then
-                        cn = 1
+                        faixa6Curva6 = 1
                     End If
                     If CDbl(txt_C.Text) <= 0.59 Then
-                        co = 6.9212 - 48.238 * perc + 207.29 * (perc * perc) - 507.17 * (perc * perc * perc) + 644.04 * (perc * perc * perc * perc) - 328.39 * (perc * perc * perc * perc * perc)
+                        faixa6Curva7 = 6.9212 - 48.238 * perc + 207.29 * (perc * perc) - 507.17 * (perc * perc * perc) + 644.04 * (perc * perc * perc * perc) - 328.39 * (perc * perc * perc * perc * perc)
                     ElseIf CDbl(txt_C.Text) > 0.59 Then
-                        co = 1
+                        faixa6Curva7 = 1
                     End If
-                    FB = (cn + co) / 2
+                    FB = (faixa6Curva6 + faixa6Curva7) / 2
                 ElseIf FT >= 17.5 And FT < 18.5 And CDbl(txt_C.Text) <= 0.59 Then
                     FB = 6.9212 - 48.238 * perc + 207.29 * (perc * perc) - 507.17 * (perc * perc * perc) + 644.04 * (perc * perc * perc * perc) - 328.39 * (perc * perc * perc * perc * perc)
                 ElseIf FT >= 17.5 And FT < 18.5 And CDbl(txt_C.Text) > 0.59 Then
                     FB = 1
                 ElseIf FT >= 18.5 And FT < 21.5 Then
                     If CDbl(txt_C.Text) <= 0.59 Then
-                        cw = 6.9212 - 48.238 * perc + 207.29 * (perc * perc) - 507.17 * (perc * perc * perc) + 644.04 * (perc * perc * perc * perc) - 328.39 * (perc * perc * perc * perc * perc)
+                        faixa7Curva7 = 6.9212 - 48.238 * perc + 207.29 * (perc * perc) - 507.17 * (perc * perc * perc) + 644.04 * (perc * perc * perc * perc) - 328.39 * (perc * perc * perc * perc * perc)
                     ElseIf CDbl(txt_C.Text) > 0.59 Then
-                        cw = 1
+                        faixa7Curva7 = 1
                     End If
                     If CDbl(txt_C.Text) <= 0.55 Then
-                        cx = 7.24 - 55.334 * perc + 254.54 * (perc * perc) - 655.33 * (perc * perc * perc) + 867.43 * (perc * perc * perc * perc) - 459.59 * (perc * perc * perc * perc * perc)
+                        faixa7Curva8 = 7.24 - 55.334 * perc + 254.54 * (perc * perc) - 655.33 * (perc * perc * perc) + 867.43 * (perc * perc * perc * perc) - 459.59 * (perc * perc * perc * perc * perc)
                     ElseIf CDbl(txt_C.Text) > 0.55 Then
-                        cx = 1
+                        faixa7Curva8 = 1
                     End If
-                    FB = (cw + cx) / 2
+                    FB = (faixa7Curva7 + faixa7Curva8) / 2
                 ElseIf FT >= 21.5 And FT < 22.5 And CDbl(txt_C.Text) <= 0.55 Then
                     FB = 7.24 - 55.334 * perc + 254.54 * (perc * perc) - 655.33 * (perc * perc * perc) + 867.43 * (perc * perc * perc * perc) - 459.59 * (perc * perc * perc * perc * perc)
                 ElseIf FT >= 21.5 And FT < 22.5 And CDbl(txt_C.Text) > 0.55 Then
                     FB = 1
                 ElseIf FT >= 22.5 And FT < 25.5 Then
                     If CDbl(txt_C.Text) <= 0.55 Then
-                        df = 7.24 - 55.334 * perc + 254.54 * (perc * perc) - 655.33 * (perc * perc * perc) + 867.43 * (perc * perc * perc * perc) - 459.59 * (perc * perc * perc * perc * perc)
+                        faixa8Curva8 = 7.24 - 55.334 * perc + 254.54 * (perc * perc) - 655.33 * (perc * perc * perc) + 867.43 * (perc * perc * perc * perc) - 459.59 * (perc * perc * perc * perc * perc)
                     ElseIf CDbl(txt_C.Text) > 0.55 Then
-                        df = 1
+                        faixa8Curva8 = 1
                     End If
                     If CDbl(txt_C.Text) <= 0.53 Then
-                        dg = 7.116 - 56.58 * perc + 273.62 * (perc * perc) - 740.01 * (perc * perc * perc) + 1021.5 * (perc * perc * perc * perc) - 559.45 * (perc * perc * perc * perc * perc)
+                        faixa8Curva9 = 7.116 - 56.58 * perc + 273.62 * (perc * perc) - 740.01 * (perc * perc * perc) + 1021.5 * (perc * perc * perc * perc) - 559.45 * (perc * perc * perc * perc * perc)
                     ElseIf CDbl(txt_C.Text) > 0.53 Then
-                        dg = 1
+                        faixa8Curva9 = 1
                     End If
-                    FB = (df + dg) / 2
+                    FB = (faixa8Curva8 + faixa8Curva9) / 2
                 ElseIf FT >= 25.5 And CDbl(txt_C.Text) <= 0.53 Then
                     FB = 7.116 - 56.58 * perc + 273.62 * (perc * perc) - 740.01 * (perc * perc * perc) + 1021.5 * (perc * perc * perc * perc) - 559.45 * (perc * perc * perc * perc * perc)
                 ElseIf CDbl(txt_C.Text) > 0.53 Then
@@ -644,7 +645,7 @@ Partial Public Class Form6
         End If
         '-------------------------------------------------------------------------------------------------------------------------------------------------------------------
         'Origem para Grao 32
-        Dim fh, fi, fq, fr, fz, ga, gi, gj, gr, gs, ha, hb, hj, hk, hs, ht As Decimal
+        Dim faixa1Curva1Min, faixa1Curva2Min, faixa2Curva2Min, faixa2Curva3Min, faixa3Curva3Min, faixa3Curva4Min, faixa4Curva4Min, faixa4Curva5Min, faixa5Curva5Min, faixa5Curva6Min, faixa6Curva6Min, faixa6Curva7Min, faixa7Curva7Min, faixa7Curva8Min, faixa8Curva8Min, faixa8Curva9Min As Decimal
         ' The Min pass starts whether or not the nominal pass ran. This test for blank or
         ' non-numeric boxes covers the nine Min boxes and the nine Max boxes that its pair checks
         ' read.
@@ -828,128 +829,128 @@ Partial Public Class Form6
                     FBMin = 1
                 ElseIf FTMin > 5.5 And FTMin < 6.5 Then
                     If CDbl(Txt_Cmin.Text) <= 0.85 Then
-                        fh = 13.121 - 101.16 * percMin + 383.76 * (percMin * percMin) - 729.9 * (percMin * percMin * percMin) + 675.13 * (percMin * percMin * percMin * percMin) - 242.44 * (percMin * percMin * percMin * percMin * percMin)
+                        faixa1Curva1Min = 13.121 - 101.16 * percMin + 383.76 * (percMin * percMin) - 729.9 * (percMin * percMin * percMin) + 675.13 * (percMin * percMin * percMin * percMin) - 242.44 * (percMin * percMin * percMin * percMin * percMin)
                     ElseIf CDbl(Txt_Cmin.Text) > 0.85 Then
-                        fh = 1
+                        faixa1Curva1Min = 1
                     End If
                     If CDbl(Txt_Cmin.Text) <= 0.81 Then
-                        fi = 10.318 - 70.135 * percMin + 248.92 * (percMin * percMin) - 454.75 * (percMin * percMin * percMin) + 411.2 * (percMin * percMin * percMin * percMin) - 146.47 * (percMin * percMin * percMin * percMin * percMin)
+                        faixa1Curva2Min = 10.318 - 70.135 * percMin + 248.92 * (percMin * percMin) - 454.75 * (percMin * percMin * percMin) + 411.2 * (percMin * percMin * percMin * percMin) - 146.47 * (percMin * percMin * percMin * percMin * percMin)
                     ElseIf CDbl(Txt_Cmin.Text) > 0.81 Then
-                        fi = 1
+                        faixa1Curva2Min = 1
                     End If
-                    FBMin = (fh + fi) / 2
+                    FBMin = (faixa1Curva1Min + faixa1Curva2Min) / 2
                 ElseIf FTMin >= 6.5 And FTMin < 7.5 And CDbl(Txt_Cmin.Text) <= 0.81 Then
                     FBMin = 10.318 - 70.135 * percMin + 248.92 * (percMin * percMin) - 454.75 * (percMin * percMin * percMin) + 411.2 * (percMin * percMin * percMin * percMin) - 146.47 * (percMin * percMin * percMin * percMin * percMin)
                 ElseIf FTMin > 6.5 And FTMin < 8.5 And CDbl(Txt_Cmin.Text) > 0.81 Then
                     FBMin = 1
                 ElseIf FTMin >= 7.5 And FTMin < 8.5 Then
                     If CDbl(Txt_Cmin.Text) <= 0.81 Then
-                        fq = 10.318 - 70.135 * percMin + 248.92 * (percMin * percMin) - 454.75 * (percMin * percMin * percMin) + 411.2 * (percMin * percMin * percMin * percMin) - 146.47 * (percMin * percMin * percMin * percMin * percMin)
+                        faixa2Curva2Min = 10.318 - 70.135 * percMin + 248.92 * (percMin * percMin) - 454.75 * (percMin * percMin * percMin) + 411.2 * (percMin * percMin * percMin * percMin) - 146.47 * (percMin * percMin * percMin * percMin * percMin)
                     ElseIf CDbl(Txt_Cmin.Text) > 0.77 Then
-                        fq = 1
+                        faixa2Curva2Min = 1
                     End If
                     If CDbl(Txt_Cmin.Text) <= 0.77 Then
-                        fr = 10.542 - 80.631 * percMin + 320.36 * (percMin * percMin) - 653.01 * (percMin * percMin * percMin) + 655.52 * (percMin * percMin * percMin * percMin) - 257.51 * (percMin * percMin * percMin * percMin * percMin)
+                        faixa2Curva3Min = 10.542 - 80.631 * percMin + 320.36 * (percMin * percMin) - 653.01 * (percMin * percMin * percMin) + 655.52 * (percMin * percMin * percMin * percMin) - 257.51 * (percMin * percMin * percMin * percMin * percMin)
                     ElseIf CDbl(Txt_Cmin.Text) > 0.77 Then
-                        fr = 1
+                        faixa2Curva3Min = 1
                     End If
-                    FBMin = (fq + fr) / 2
+                    FBMin = (faixa2Curva2Min + faixa2Curva3Min) / 2
                 ElseIf FTMin >= 8.5 And FTMin < 9.5 And CDbl(Txt_Cmin.Text) <= 0.77 Then
                     FBMin = 10.542 - 80.631 * percMin + 320.36 * (percMin * percMin) - 653.01 * (percMin * percMin * percMin) + 655.52 * (percMin * percMin * percMin * percMin) - 257.51 * (percMin * percMin * percMin * percMin * percMin)
                 ElseIf FTMin > 8.5 And FTMin < 9.5 And CDbl(Txt_Cmin.Text) > 0.77 Then
                     FBMin = 1
                 ElseIf FTMin >= 9.5 And FTMin < 10.5 Then
                     If CDbl(Txt_Cmin.Text) <= 0.77 Then
-                        fz = 10.542 - 80.631 * percMin + 320.36 * (percMin * percMin) - 653.01 * (percMin * percMin * percMin) + 655.52 * (percMin * percMin * percMin * percMin) - 257.51 * (percMin * percMin * percMin * percMin * percMin)
+                        faixa3Curva3Min = 10.542 - 80.631 * percMin + 320.36 * (percMin * percMin) - 653.01 * (percMin * percMin * percMin) + 655.52 * (percMin * percMin * percMin * percMin) - 257.51 * (percMin * percMin * percMin * percMin * percMin)
                     ElseIf CDbl(Txt_Cmin.Text) > 0.77 Then
-                        fz = 1
+                        faixa3Curva3Min = 1
                     End If
                     If CDbl(Txt_Cmin.Text) <= 0.73 Then
-                        ga = 9.034 - 64.879 * percMin + 252.92 * (percMin * percMin) - 515.53 * (percMin * percMin * percMin) + 522.33 * (percMin * percMin * percMin * percMin) - 208.46 * (percMin * percMin * percMin * percMin * percMin)
+                        faixa3Curva4Min = 9.034 - 64.879 * percMin + 252.92 * (percMin * percMin) - 515.53 * (percMin * percMin * percMin) + 522.33 * (percMin * percMin * percMin * percMin) - 208.46 * (percMin * percMin * percMin * percMin * percMin)
                     ElseIf CDbl(Txt_Cmin.Text) > 0.73 Then
-                        ga = 1
+                        faixa3Curva4Min = 1
                     End If
-                    FBMin = (fz + ga) / 2
+                    FBMin = (faixa3Curva3Min + faixa3Curva4Min) / 2
                 ElseIf FTMin >= 10.5 And FTMin < 11.5 And CDbl(Txt_Cmin.Text) <= 0.73 Then
                     FBMin = 9.034 - 64.879 * percMin + 252.92 * (percMin * percMin) - 515.53 * (percMin * percMin * percMin) + 522.33 * (percMin * percMin * percMin * percMin) - 208.46 * (percMin * percMin * percMin * percMin * percMin)
                 ElseIf FTMin >= 10.5 And FTMin < 11.5 And CDbl(Txt_Cmin.Text) > 0.73 Then
                     FBMin = 1
                 ElseIf FTMin >= 11.5 And FTMin < 12.5 Then
                     If CDbl(Txt_Cmin.Text) <= 0.73 Then
-                        gi = 9.034 - 64.879 * percMin + 252.92 * (percMin * percMin) - 515.53 * (percMin * percMin * percMin) + 522.33 * (percMin * percMin * percMin * percMin) - 208.46 * (percMin * percMin * percMin * percMin * percMin)
+                        faixa4Curva4Min = 9.034 - 64.879 * percMin + 252.92 * (percMin * percMin) - 515.53 * (percMin * percMin * percMin) + 522.33 * (percMin * percMin * percMin * percMin) - 208.46 * (percMin * percMin * percMin * percMin * percMin)
                     ElseIf CDbl(Txt_Cmin.Text) > 0.73 Then
-                        gi = 1
+                        faixa4Curva4Min = 1
                     End If
                     If CDbl(Txt_Cmin.Text) <= 0.67 Then
-                        gj = 8.0941 - 55.906 * percMin + 219.38 * (percMin * percMin) - 466.23 * (percMin * percMin * percMin) + 504.97 * (percMin * percMin * percMin * percMin) - 219.45 * (percMin * percMin * percMin * percMin * percMin)
+                        faixa4Curva5Min = 8.0941 - 55.906 * percMin + 219.38 * (percMin * percMin) - 466.23 * (percMin * percMin * percMin) + 504.97 * (percMin * percMin * percMin * percMin) - 219.45 * (percMin * percMin * percMin * percMin * percMin)
                     ElseIf CDbl(Txt_Cmin.Text) > 0.67 Then
-                        gj = 1
+                        faixa4Curva5Min = 1
                     End If
-                    FBMin = (gi + gj) / 2
+                    FBMin = (faixa4Curva4Min + faixa4Curva5Min) / 2
                 ElseIf FTMin >= 12.5 And FTMin < 13.5 And CDbl(Txt_Cmin.Text) <= 0.67 Then
                     FBMin = 8.0941 - 55.906 * percMin + 219.38 * (percMin * percMin) - 466.23 * (percMin * percMin * percMin) + 504.97 * (percMin * percMin * percMin * percMin) - 219.45 * (percMin * percMin * percMin * percMin * percMin)
                 ElseIf FTMin >= 12.5 And FTMin < 13.5 And CDbl(Txt_Cmin.Text) > 0.67 Then
                     FBMin = 1
                 ElseIf FTMin >= 13.5 And FTMin < 14.5 Then
                     If CDbl(Txt_Cmin.Text) <= 0.67 Then
-                        gr = 8.0941 - 55.906 * percMin + 219.38 * (percMin * percMin) - 466.23 * (percMin * percMin * percMin) + 504.97 * (percMin * percMin * percMin * percMin) - 219.45 * (percMin * percMin * percMin * percMin * percMin)
+                        faixa5Curva5Min = 8.0941 - 55.906 * percMin + 219.38 * (percMin * percMin) - 466.23 * (percMin * percMin * percMin) + 504.97 * (percMin * percMin * percMin * percMin) - 219.45 * (percMin * percMin * percMin * percMin * percMin)
                     ElseIf CDbl(Txt_Cmin.Text) > 0.67 Then
-                        gr = 1
+                        faixa5Curva5Min = 1
                     End If
                     If CDbl(Txt_Cmin.Text) <= 0.63 Then
-                        gs = 9.0484 - 77.438 * percMin + 362.81 * (percMin * percMin) - 895.73 * (percMin * percMin * percMin) + 1101.9 * (percMin * percMin * percMin * percMin) - 532.49 * (percMin * percMin * percMin * percMin * percMin)
+                        faixa5Curva6Min = 9.0484 - 77.438 * percMin + 362.81 * (percMin * percMin) - 895.73 * (percMin * percMin * percMin) + 1101.9 * (percMin * percMin * percMin * percMin) - 532.49 * (percMin * percMin * percMin * percMin * percMin)
                     ElseIf CDbl(Txt_Cmin.Text) > 0.63 Then
-                        gs = 1
+                        faixa5Curva6Min = 1
                     End If
-                    FBMin = (gr + gs) / 2
+                    FBMin = (faixa5Curva5Min + faixa5Curva6Min) / 2
                 ElseIf FTMin >= 14.5 And FTMin < 15.5 And CDbl(Txt_Cmin.Text) <= 0.63 Then
                     FBMin = 9.0484 - 77.438 * percMin + 362.81 * (percMin * percMin) - 895.73 * (percMin * percMin * percMin) + 1101.9 * (percMin * percMin * percMin * percMin) - 532.49 * (percMin * percMin * percMin * percMin * percMin)
                 ElseIf FTMin >= 14.5 And FTMin < 15.5 And CDbl(Txt_Cmin.Text) > 0.63 Then
                     FBMin = 1
                 ElseIf FTMin >= 15.5 And FTMin < 17.5 Then
                     If CDbl(Txt_Cmin.Text) <= 0.63 Then
-                        ha = 9.0484 - 77.438 * percMin + 362.81 * (percMin * percMin) - 895.73 * (percMin * percMin * percMin) + 1101.9 * (percMin * percMin * percMin * percMin) - 532.49 * (percMin * percMin * percMin * percMin * percMin)
+                        faixa6Curva6Min = 9.0484 - 77.438 * percMin + 362.81 * (percMin * percMin) - 895.73 * (percMin * percMin * percMin) + 1101.9 * (percMin * percMin * percMin * percMin) - 532.49 * (percMin * percMin * percMin * percMin * percMin)
                     ElseIf CDbl(Txt_Cmin.Text) > 0.63 Then
-                        ha = 1
+                        faixa6Curva6Min = 1
                     End If
                     If CDbl(Txt_Cmin.Text) <= 0.59 Then
-                        hb = 6.9212 - 48.238 * percMin + 207.29 * (percMin * percMin) - 507.17 * (percMin * percMin * percMin) + 644.04 * (percMin * percMin * percMin * percMin) - 328.39 * (percMin * percMin * percMin * percMin * percMin)
+                        faixa6Curva7Min = 6.9212 - 48.238 * percMin + 207.29 * (percMin * percMin) - 507.17 * (percMin * percMin * percMin) + 644.04 * (percMin * percMin * percMin * percMin) - 328.39 * (percMin * percMin * percMin * percMin * percMin)
                     ElseIf CDbl(Txt_Cmin.Text) > 0.59 Then
-                        hb = 1
+                        faixa6Curva7Min = 1
                     End If
-                    FBMin = (ha + hb) / 2
+                    FBMin = (faixa6Curva6Min + faixa6Curva7Min) / 2
                 ElseIf FTMin >= 17.5 And FTMin < 18.5 And CDbl(Txt_Cmin.Text) <= 0.59 Then
                     FBMin = 6.9212 - 48.238 * percMin + 207.29 * (percMin * percMin) - 507.17 * (percMin * percMin * percMin) + 644.04 * (percMin * percMin * percMin * percMin) - 328.39 * (percMin * percMin * percMin * percMin * percMin)
                 ElseIf FTMin >= 17.5 And FTMin < 18.5 And CDbl(Txt_Cmin.Text) > 0.59 Then
                     FBMin = 1
                 ElseIf FTMin >= 18.5 And FTMin < 21.5 Then
                     If CDbl(Txt_Cmin.Text) <= 0.59 Then
-                        hj = 6.9212 - 48.238 * percMin + 207.29 * (percMin * percMin) - 507.17 * (percMin * percMin * percMin) + 644.04 * (percMin * percMin * percMin * percMin) - 328.39 * (percMin * percMin * percMin * percMin * percMin)
+                        faixa7Curva7Min = 6.9212 - 48.238 * percMin + 207.29 * (percMin * percMin) - 507.17 * (percMin * percMin * percMin) + 644.04 * (percMin * percMin * percMin * percMin) - 328.39 * (percMin * percMin * percMin * percMin * percMin)
                     ElseIf CDbl(Txt_Cmin.Text) > 0.59 Then
-                        hj = 1
+                        faixa7Curva7Min = 1
                     End If
                     If CDbl(Txt_Cmin.Text) <= 0.55 Then
-                        hk = 7.24 - 55.334 * percMin + 254.54 * (percMin * percMin) - 655.33 * (percMin * percMin * percMin) + 867.43 * (percMin * percMin * percMin * percMin) - 459.59 * (percMin * percMin * percMin * percMin * percMin)
+                        faixa7Curva8Min = 7.24 - 55.334 * percMin + 254.54 * (percMin * percMin) - 655.33 * (percMin * percMin * percMin) + 867.43 * (percMin * percMin * percMin * percMin) - 459.59 * (percMin * percMin * percMin * percMin * percMin)
                     ElseIf CDbl(Txt_Cmin.Text) > 0.55 Then
-                        hk = 1
+                        faixa7Curva8Min = 1
                     End If
-                    FBMin = (hj + hk) / 2
+                    FBMin = (faixa7Curva7Min + faixa7Curva8Min) / 2
                 ElseIf FTMin >= 21.5 And FTMin < 22.5 And CDbl(Txt_Cmin.Text) <= 0.55 Then
                     FBMin = 7.24 - 55.334 * percMin + 254.54 * (percMin * percMin) - 655.33 * (percMin * percMin * percMin) + 867.43 * (percMin * percMin * percMin * percMin) - 459.59 * (percMin * percMin * percMin * percMin * percMin)
                 ElseIf FTMin >= 21.5 And FTMin < 22.5 And CDbl(Txt_Cmin.Text) > 0.55 Then
                     FBMin = 1
                 ElseIf FTMin >= 22.5 And FTMin < 25.5 Then
                     If CDbl(Txt_Cmin.Text) <= 0.55 Then
-                        hs = 7.24 - 55.334 * percMin + 254.54 * (percMin * percMin) - 655.33 * (percMin * percMin * percMin) + 867.43 * (percMin * percMin * percMin * percMin) - 459.59 * (percMin * percMin * percMin * percMin * percMin)
+                        faixa8Curva8Min = 7.24 - 55.334 * percMin + 254.54 * (percMin * percMin) - 655.33 * (percMin * percMin * percMin) + 867.43 * (percMin * percMin * percMin * percMin) - 459.59 * (percMin * percMin * percMin * percMin * percMin)
                     ElseIf CDbl(Txt_Cmin.Text) > 0.55 Then
-                        hs = 1
+                        faixa8Curva8Min = 1
                     End If
                     If CDbl(Txt_Cmin.Text) <= 0.53 Then
-                        ht = 7.116 - 56.58 * percMin + 273.62 * (percMin * percMin) - 740.01 * (percMin * percMin * percMin) + 1021.5 * (percMin * percMin * percMin * percMin) - 559.45 * (percMin * percMin * percMin * percMin * percMin)
+                        faixa8Curva9Min = 7.116 - 56.58 * percMin + 273.62 * (percMin * percMin) - 740.01 * (percMin * percMin * percMin) + 1021.5 * (percMin * percMin * percMin * percMin) - 559.45 * (percMin * percMin * percMin * percMin * percMin)
                     ElseIf CDbl(Txt_Cmin.Text) > 0.53 Then
-                        ht = 1
+                        faixa8Curva9Min = 1
                     End If
-                    FBMin = (hs + ht) / 2
+                    FBMin = (faixa8Curva8Min + faixa8Curva9Min) / 2
                 ElseIf FTMin >= 25.5 And CDbl(Txt_Cmin.Text) <= 0.53 Then
                     FBMin = 7.116 - 56.58 * percMin + 273.62 * (percMin * percMin) - 740.01 * (percMin * percMin * percMin) + 1021.5 * (percMin * percMin * percMin * percMin) - 559.45 * (percMin * percMin * percMin * percMin * percMin)
                 ElseIf CDbl(Txt_Cmin.Text) > 0.53 Then
@@ -1079,7 +1080,7 @@ Partial Public Class Form6
             End If
         End If
 
-        Dim kd, ke, km, kn, kv, kw, le, lf, ln, lo, lw, lx, mf, mg, mp, mq As Decimal
+        Dim faixa1Curva1Max, faixa1Curva2Max, faixa2Curva2Max, faixa2Curva3Max, faixa3Curva3Max, faixa3Curva4Max, faixa4Curva4Max, faixa4Curva5Max, faixa5Curva5Max, faixa5Curva6Max, faixa6Curva6Max, faixa6Curva7Max, faixa7Curva7Max, faixa7Curva8Max, faixa8Curva8Max, faixa8Curva9Max As Decimal
         ' The Max pass runs after the Min pass whatever the outcome of the first two passes. This
         ' test for blank or non-numeric boxes covers the nine Max boxes and the nine nominal boxes
         ' that its checks read.
@@ -1301,128 +1302,128 @@ Partial Public Class Form6
                     FBMax = 1
                 ElseIf FTMax > 5.5 And FTMax < 6.5 Then
                     If CDbl(Txt_CMax.Text) <= 0.85 Then
-                        kd = 13.121 - 101.16 * percMax + 383.76 * (percMax * percMax) - 729.9 * (percMax * percMax * percMax) + 675.13 * (percMax * percMax * percMax * percMax) - 242.44 * (percMax * percMax * percMax * percMax * percMax)
+                        faixa1Curva1Max = 13.121 - 101.16 * percMax + 383.76 * (percMax * percMax) - 729.9 * (percMax * percMax * percMax) + 675.13 * (percMax * percMax * percMax * percMax) - 242.44 * (percMax * percMax * percMax * percMax * percMax)
                     ElseIf CDbl(Txt_CMax.Text) > 0.85 Then
-                        kd = 1
+                        faixa1Curva1Max = 1
                     End If
                     If CDbl(Txt_CMax.Text) <= 0.81 Then
-                        ke = 10.318 - 70.135 * percMax + 248.92 * (percMax * percMax) - 454.75 * (percMax * percMax * percMax) + 411.2 * (percMax * percMax * percMax * percMax) - 146.47 * (percMax * percMax * percMax * percMax * percMax)
+                        faixa1Curva2Max = 10.318 - 70.135 * percMax + 248.92 * (percMax * percMax) - 454.75 * (percMax * percMax * percMax) + 411.2 * (percMax * percMax * percMax * percMax) - 146.47 * (percMax * percMax * percMax * percMax * percMax)
                     ElseIf CDbl(Txt_CMax.Text) > 0.81 Then
-                        ke = 1
+                        faixa1Curva2Max = 1
                     End If
-                    FBMax = (kd + ke) / 2
+                    FBMax = (faixa1Curva1Max + faixa1Curva2Max) / 2
                 ElseIf FTMax >= 6.5 And FTMax < 7.5 And CDbl(Txt_CMax.Text) <= 0.81 Then
                     FBMax = 10.318 - 70.135 * percMax + 248.92 * (percMax * percMax) - 454.75 * (percMax * percMax * percMax) + 411.2 * (percMax * percMax * percMax * percMax) - 146.47 * (percMax * percMax * percMax * percMax * percMax)
                 ElseIf FTMax > 6.5 And FTMax < 8.5 And CDbl(Txt_CMax.Text) > 0.81 Then
                     FBMax = 1
                 ElseIf FTMax >= 7.5 And FTMax < 8.5 Then
                     If CDbl(Txt_CMax.Text) <= 0.81 Then
-                        km = 10.318 - 70.135 * percMax + 248.92 * (percMax * percMax) - 454.75 * (percMax * percMax * percMax) + 411.2 * (percMax * percMax * percMax * percMax) - 146.47 * (percMax * percMax * percMax * percMax * percMax)
+                        faixa2Curva2Max = 10.318 - 70.135 * percMax + 248.92 * (percMax * percMax) - 454.75 * (percMax * percMax * percMax) + 411.2 * (percMax * percMax * percMax * percMax) - 146.47 * (percMax * percMax * percMax * percMax * percMax)
                     ElseIf CDbl(Txt_CMax.Text) > 0.77 Then
-                        km = 1
+                        faixa2Curva2Max = 1
                     End If
                     If CDbl(Txt_CMax.Text) <= 0.77 Then
-                        kn = 10.542 - 80.631 * percMax + 320.36 * (percMax * percMax) - 653.01 * (percMax * percMax * percMax) + 655.52 * (percMax * percMax * percMax * percMax) - 257.51 * (percMax * percMax * percMax * percMax * percMax)
+                        faixa2Curva3Max = 10.542 - 80.631 * percMax + 320.36 * (percMax * percMax) - 653.01 * (percMax * percMax * percMax) + 655.52 * (percMax * percMax * percMax * percMax) - 257.51 * (percMax * percMax * percMax * percMax * percMax)
                     ElseIf CDbl(Txt_CMax.Text) > 0.77 Then
-                        kn = 1
+                        faixa2Curva3Max = 1
                     End If
-                    FBMax = (km + kn) / 2
+                    FBMax = (faixa2Curva2Max + faixa2Curva3Max) / 2
                 ElseIf FTMax >= 8.5 And FTMax < 9.5 And CDbl(Txt_CMax.Text) <= 0.77 Then
                     FBMax = 10.542 - 80.631 * percMax + 320.36 * (percMax * percMax) - 653.01 * (percMax * percMax * percMax) + 655.52 * (percMax * percMax * percMax * percMax) - 257.51 * (percMax * percMax * percMax * percMax * percMax)
                 ElseIf FTMax > 8.5 And FTMax < 9.5 And CDbl(Txt_CMax.Text) > 0.77 Then
                     FBMax = 1
                 ElseIf FTMax >= 9.5 And FTMax < 10.5 Then
                     If CDbl(Txt_CMax.Text) <= 0.77 Then
-                        kv = 10.542 - 80.631 * percMax + 320.36 * (percMax * percMax) - 653.01 * (percMax * percMax * percMax) + 655.52 * (percMax * percMax * percMax * percMax) - 257.51 * (percMax * percMax * percMax * percMax * percMax)
+                        faixa3Curva3Max = 10.542 - 80.631 * percMax + 320.36 * (percMax * percMax) - 653.01 * (percMax * percMax * percMax) + 655.52 * (percMax * percMax * percMax * percMax) - 257.51 * (percMax * percMax * percMax * percMax * percMax)
                     ElseIf CDbl(Txt_CMax.Text) > 0.77 Then
-                        kv = 1
+                        faixa3Curva3Max = 1
                     End If
                     If CDbl(Txt_CMax.Text) <= 0.73 Then
-                        kw = 9.034 - 64.879 * percMax + 252.92 * (percMax * percMax) - 515.53 * (percMax * percMax * percMax) + 522.33 * (percMax * percMax * percMax * percMax) - 208.46 * (percMax * percMax * percMax * percMax * percMax)
+                        faixa3Curva4Max = 9.034 - 64.879 * percMax + 252.92 * (percMax * percMax) - 515.53 * (percMax * percMax * percMax) + 522.33 * (percMax * percMax * percMax * percMax) - 208.46 * (percMax * percMax * percMax * percMax * percMax)
                     ElseIf CDbl(Txt_CMax.Text) > 0.73 Then
-                        kw = 1
+                        faixa3Curva4Max = 1
                     End If
-                    FBMax = (kv + kw) / 2
+                    FBMax = (faixa3Curva3Max + faixa3Curva4Max) / 2
                 ElseIf FTMax >= 10.5 And FTMax < 11.5 And CDbl(Txt_CMax.Text) <= 0.73 Then
                     FBMax = 9.034 - 64.879 * percMax + 252.92 * (percMax * percMax) - 515.53 * (percMax * percMax * percMax) + 522.33 * (percMax * percMax * percMax * percMax) - 208.46 * (percMax * percMax * percMax * percMax * percMax)
                 ElseIf FTMax >= 10.5 And FTMax < 11.5 And CDbl(Txt_CMax.Text) > 0.73 Then
                     FBMax = 1
                 ElseIf FTMax >= 11.5 And FTMax < 12.5 Then
                     If CDbl(Txt_CMax.Text) <= 0.73 Then
-                        le = 9.034 - 64.879 * percMax + 252.92 * (percMax * percMax) - 515.53 * (percMax * percMax * percMax) + 522.33 * (percMax * percMax * percMax * percMax) - 208.46 * (percMax * percMax * percMax * percMax * percMax)
+                        faixa4Curva4Max = 9.034 - 64.879 * percMax + 252.92 * (percMax * percMax) - 515.53 * (percMax * percMax * percMax) + 522.33 * (percMax * percMax * percMax * percMax) - 208.46 * (percMax * percMax * percMax * percMax * percMax)
                     ElseIf CDbl(Txt_CMax.Text) > 0.73 Then
-                        le = 1
+                        faixa4Curva4Max = 1
                     End If
                     If CDbl(Txt_CMax.Text) <= 0.67 Then
-                        lf = 8.0941 - 55.906 * percMax + 219.38 * (percMax * percMax) - 466.23 * (percMax * percMax * percMax) + 504.97 * (percMax * percMax * percMax * percMax) - 219.45 * (percMax * percMax * percMax * percMax * percMax)
+                        faixa4Curva5Max = 8.0941 - 55.906 * percMax + 219.38 * (percMax * percMax) - 466.23 * (percMax * percMax * percMax) + 504.97 * (percMax * percMax * percMax * percMax) - 219.45 * (percMax * percMax * percMax * percMax * percMax)
                     ElseIf CDbl(Txt_CMax.Text) > 0.67 Then
-                        lf = 1
+                        faixa4Curva5Max = 1
                     End If
-                    FBMax = (le + lf) / 2
+                    FBMax = (faixa4Curva4Max + faixa4Curva5Max) / 2
                 ElseIf FTMax >= 12.5 And FTMax < 13.5 And CDbl(Txt_CMax.Text) <= 0.67 Then
                     FBMax = 8.0941 - 55.906 * percMax + 219.38 * (percMax * percMax) - 466.23 * (percMax * percMax * percMax) + 504.97 * (percMax * percMax * percMax * percMax) - 219.45 * (percMax * percMax * percMax * percMax * percMax)
                 ElseIf FTMax >= 12.5 And FTMax < 13.5 And CDbl(Txt_CMax.Text) > 0.67 Then
                     FBMax = 1
                 ElseIf FTMax >= 13.5 And FTMax < 14.5 Then
                     If CDbl(Txt_CMax.Text) <= 0.67 Then
-                        ln = 8.0941 - 55.906 * percMax + 219.38 * (percMax * percMax) - 466.23 * (percMax * percMax * percMax) + 504.97 * (percMax * percMax * percMax * percMax) - 219.45 * (percMax * percMax * percMax * percMax * percMax)
+                        faixa5Curva5Max = 8.0941 - 55.906 * percMax + 219.38 * (percMax * percMax) - 466.23 * (percMax * percMax * percMax) + 504.97 * (percMax * percMax * percMax * percMax) - 219.45 * (percMax * percMax * percMax * percMax * percMax)
                     ElseIf CDbl(Txt_CMax.Text) > 0.67 Then
-                        ln = 1
+                        faixa5Curva5Max = 1
                     End If
                     If CDbl(Txt_CMax.Text) <= 0.63 Then
-                        lo = 9.0484 - 77.438 * percMax + 362.81 * (percMax * percMax) - 895.73 * (percMax * percMax * percMax) + 1101.9 * (percMax * percMax * percMax * percMax) - 532.49 * (percMax * percMax * percMax * percMax * percMax)
+                        faixa5Curva6Max = 9.0484 - 77.438 * percMax + 362.81 * (percMax * percMax) - 895.73 * (percMax * percMax * percMax) + 1101.9 * (percMax * percMax * percMax * percMax) - 532.49 * (percMax * percMax * percMax * percMax * percMax)
                     ElseIf CDbl(Txt_CMax.Text) > 0.63 Then
-                        lo = 1
+                        faixa5Curva6Max = 1
                     End If
-                    FBMax = (ln + lo) / 2
+                    FBMax = (faixa5Curva5Max + faixa5Curva6Max) / 2
                 ElseIf FTMax >= 14.5 And FTMax < 15.5 And CDbl(Txt_CMax.Text) <= 0.63 Then
                     FBMax = 9.0484 - 77.438 * percMax + 362.81 * (percMax * percMax) - 895.73 * (percMax * percMax * percMax) + 1101.9 * (percMax * percMax * percMax * percMax) - 532.49 * (percMax * percMax * percMax * percMax * percMax)
                 ElseIf FTMax >= 14.5 And FTMax < 15.5 And CDbl(Txt_CMax.Text) > 0.63 Then
                     FBMax = 1
                 ElseIf FTMax >= 15.5 And FTMax < 17.5 Then
                     If CDbl(Txt_CMax.Text) <= 0.63 Then
-                        lw = 9.0484 - 77.438 * percMax + 362.81 * (percMax * percMax) - 895.73 * (percMax * percMax * percMax) + 1101.9 * (percMax * percMax * percMax * percMax) - 532.49 * (percMax * percMax * percMax * percMax * percMax)
+                        faixa6Curva6Max = 9.0484 - 77.438 * percMax + 362.81 * (percMax * percMax) - 895.73 * (percMax * percMax * percMax) + 1101.9 * (percMax * percMax * percMax * percMax) - 532.49 * (percMax * percMax * percMax * percMax * percMax)
                     ElseIf CDbl(Txt_CMax.Text) > 0.63 Then
-                        lw = 1
+                        faixa6Curva6Max = 1
                     End If
                     If CDbl(Txt_CMax.Text) <= 0.59 Then
-                        lx = 6.9212 - 48.238 * percMax + 207.29 * (percMax * percMax) - 507.17 * (percMax * percMax * percMax) + 644.04 * (percMax * percMax * percMax * percMax) - 328.39 * (percMax * percMax * percMax * percMax * percMax)
+                        faixa6Curva7Max = 6.9212 - 48.238 * percMax + 207.29 * (percMax * percMax) - 507.17 * (percMax * percMax * percMax) + 644.04 * (percMax * percMax * percMax * percMax) - 328.39 * (percMax * percMax * percMax * percMax * percMax)
                     ElseIf CDbl(Txt_CMax.Text) > 0.59 Then
-                        lx = 1
+                        faixa6Curva7Max = 1
                     End If
-                    FBMax = (lw + lx) / 2
+                    FBMax = (faixa6Curva6Max + faixa6Curva7Max) / 2
                 ElseIf FTMax >= 17.5 And FTMax < 18.5 And CDbl(Txt_CMax.Text) <= 0.59 Then
                     FBMax = 6.9212 - 48.238 * percMax + 207.29 * (percMax * percMax) - 507.17 * (percMax * percMax * percMax) + 644.04 * (percMax * percMax * percMax * percMax) - 328.39 * (percMax * percMax * percMax * percMax * percMax)
                 ElseIf FTMax >= 17.5 And FTMax < 18.5 And CDbl(Txt_CMax.Text) > 0.59 Then
                     FBMax = 1
                 ElseIf FTMax >= 18.5 And FTMax < 21.5 Then
                     If CDbl(Txt_CMax.Text) <= 0.59 Then
-                        mf = 6.9212 - 48.238 * percMax + 207.29 * (percMax * percMax) - 507.17 * (percMax * percMax * percMax) + 644.04 * (percMax * percMax * percMax * percMax) - 328.39 * (percMax * percMax * percMax * percMax * percMax)
+                        faixa7Curva7Max = 6.9212 - 48.238 * percMax + 207.29 * (percMax * percMax) - 507.17 * (percMax * percMax * percMax) + 644.04 * (percMax * percMax * percMax * percMax) - 328.39 * (percMax * percMax * percMax * percMax * percMax)
                     ElseIf CDbl(Txt_CMax.Text) > 0.59 Then
-                        mf = 1
+                        faixa7Curva7Max = 1
                     End If
                     If CDbl(Txt_CMax.Text) <= 0.55 Then
-                        mg = 7.24 - 55.334 * percMax + 254.54 * (percMax * percMax) - 655.33 * (percMax * percMax * percMax) + 867.43 * (percMax * percMax * percMax * percMax) - 459.59 * (percMax * percMax * percMax * percMax * percMax)
+                        faixa7Curva8Max = 7.24 - 55.334 * percMax + 254.54 * (percMax * percMax) - 655.33 * (percMax * percMax * percMax) + 867.43 * (percMax * percMax * percMax * percMax) - 459.59 * (percMax * percMax * percMax * percMax * percMax)
                     ElseIf CDbl(Txt_CMax.Text) > 0.55 Then
-                        mg = 1
+                        faixa7Curva8Max = 1
                     End If
-                    FBMax = (mf + mg) / 2
+                    FBMax = (faixa7Curva7Max + faixa7Curva8Max) / 2
                 ElseIf FTMax >= 21.5 And FTMax < 22.5 And CDbl(Txt_CMax.Text) <= 0.55 Then
                     FBMax = 7.24 - 55.334 * percMax + 254.54 * (percMax * percMax) - 655.33 * (percMax * percMax * percMax) + 867.43 * (percMax * percMax * percMax * percMax) - 459.59 * (percMax * percMax * percMax * percMax * percMax)
                 ElseIf FTMax >= 21.5 And FTMax < 22.5 And CDbl(Txt_CMax.Text) > 0.55 Then
                     FBMax = 1
                 ElseIf FTMax >= 22.5 And FTMax < 25.5 Then
                     If CDbl(Txt_CMax.Text) <= 0.55 Then
-                        mp = 7.24 - 55.334 * percMax + 254.54 * (percMax * percMax) - 655.33 * (percMax * percMax * percMax) + 867.43 * (percMax * percMax * percMax * percMax) - 459.59 * (percMax * percMax * percMax * percMax * percMax)
+                        faixa8Curva8Max = 7.24 - 55.334 * percMax + 254.54 * (percMax * percMax) - 655.33 * (percMax * percMax * percMax) + 867.43 * (percMax * percMax * percMax * percMax) - 459.59 * (percMax * percMax * percMax * percMax * percMax)
                     ElseIf CDbl(Txt_CMax.Text) > 0.55 Then
-                        mp = 1
+                        faixa8Curva8Max = 1
                     End If
                     If CDbl(Txt_CMax.Text) <= 0.53 Then
-                        mq = 7.116 - 56.58 * percMax + 273.62 * (percMax * percMax) - 740.01 * (percMax * percMax * percMax) + 1021.5 * (percMax * percMax * percMax * percMax) - 559.45 * (percMax * percMax * percMax * percMax * percMax)
+                        faixa8Curva9Max = 7.116 - 56.58 * percMax + 273.62 * (percMax * percMax) - 740.01 * (percMax * percMax * percMax) + 1021.5 * (percMax * percMax * percMax * percMax) - 559.45 * (percMax * percMax * percMax * percMax * percMax)
                     ElseIf CDbl(Txt_CMax.Text) > 0.53 Then
-                        mq = 1
+                        faixa8Curva9Max = 1
                     End If
-                    FBMax = (mp + mq) / 2
+                    FBMax = (faixa8Curva8Max + faixa8Curva9Max) / 2
                 ElseIf FTMax >= 25.5 And CDbl(Txt_CMax.Text) <= 0.53 Then
                     FBMax = 7.116 - 56.58 * percMax + 273.62 * (percMax * percMax) - 740.01 * (percMax * percMax * percMax) + 1021.5 * (percMax * percMax * percMax * percMax) - 559.45 * (percMax * percMax * percMax * percMax * percMax)
                 ElseIf CDbl(Txt_CMax.Text) > 0.53 Then
