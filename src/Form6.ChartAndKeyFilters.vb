@@ -169,26 +169,26 @@ Partial Public Class Form6
             ' is built above but not yet added, so this does not remove it.
             Chart1.Series.Clear()
 
-            ' Despite its name, this series holds the measured curve taken from txt_00 to txt_14.
-            Dim Chrt1Min = New Series("Curva de Temperabilidade Jominy Real")
-            Chrt1Min.ChartType = SeriesChartType.Spline
-            Chrt1Min.Color = Color.Blue
-            Chrt1Min.BorderWidth = 2
-            Chrt1Min.Points.AddY(Convert.ToDouble(gg0))
-            Chrt1Min.Points.AddY(Convert.ToDouble(gg1))
-            Chrt1Min.Points.AddY(Convert.ToDouble(gg2))
-            Chrt1Min.Points.AddY(Convert.ToDouble(gg3))
-            Chrt1Min.Points.AddY(Convert.ToDouble(gg4))
-            Chrt1Min.Points.AddY(Convert.ToDouble(gg5))
-            Chrt1Min.Points.AddY(Convert.ToDouble(gg6))
-            Chrt1Min.Points.AddY(Convert.ToDouble(gg7))
-            Chrt1Min.Points.AddY(Convert.ToDouble(gg8))
-            Chrt1Min.Points.AddY(Convert.ToDouble(gg9))
-            Chrt1Min.Points.AddY(Convert.ToDouble(gg10))
-            Chrt1Min.Points.AddY(Convert.ToDouble(gg11))
-            Chrt1Min.Points.AddY(Convert.ToDouble(gg12))
-            Chrt1Min.Points.AddY(Convert.ToDouble(gg13))
-            Chrt1Min.Points.AddY(Convert.ToDouble(gg14))
+            ' This series holds the measured curve taken from txt_00 to txt_14.
+            Dim Chrt1Real = New Series("Curva de Temperabilidade Jominy Real")
+            Chrt1Real.ChartType = SeriesChartType.Spline
+            Chrt1Real.Color = Color.Blue
+            Chrt1Real.BorderWidth = 2
+            Chrt1Real.Points.AddY(Convert.ToDouble(gg0))
+            Chrt1Real.Points.AddY(Convert.ToDouble(gg1))
+            Chrt1Real.Points.AddY(Convert.ToDouble(gg2))
+            Chrt1Real.Points.AddY(Convert.ToDouble(gg3))
+            Chrt1Real.Points.AddY(Convert.ToDouble(gg4))
+            Chrt1Real.Points.AddY(Convert.ToDouble(gg5))
+            Chrt1Real.Points.AddY(Convert.ToDouble(gg6))
+            Chrt1Real.Points.AddY(Convert.ToDouble(gg7))
+            Chrt1Real.Points.AddY(Convert.ToDouble(gg8))
+            Chrt1Real.Points.AddY(Convert.ToDouble(gg9))
+            Chrt1Real.Points.AddY(Convert.ToDouble(gg10))
+            Chrt1Real.Points.AddY(Convert.ToDouble(gg11))
+            Chrt1Real.Points.AddY(Convert.ToDouble(gg12))
+            Chrt1Real.Points.AddY(Convert.ToDouble(gg13))
+            Chrt1Real.Points.AddY(Convert.ToDouble(gg14))
 
             'pj0
             g0Min = pj0Min
@@ -252,31 +252,31 @@ Partial Public Class Form6
 
 
             ' This series holds the minimum curve, built from the pjNMin values.
-            Dim Chrt1Min2 = New Series("Curva de Temperabilidade Jominy Mínima")
-            Chrt1Min2.ChartType = SeriesChartType.Spline
-            Chrt1Min2.Color = Color.Green
-            Chrt1Min2.BorderWidth = 2
-            Chrt1Min2.Points.AddY(Convert.ToDouble(gg0Min))
-            Chrt1Min2.Points.AddY(Convert.ToDouble(gg1Min))
-            Chrt1Min2.Points.AddY(Convert.ToDouble(gg2Min))
-            Chrt1Min2.Points.AddY(Convert.ToDouble(gg3Min))
-            Chrt1Min2.Points.AddY(Convert.ToDouble(gg4Min))
-            Chrt1Min2.Points.AddY(Convert.ToDouble(gg5Min))
-            Chrt1Min2.Points.AddY(Convert.ToDouble(gg6Min))
-            Chrt1Min2.Points.AddY(Convert.ToDouble(gg7Min))
-            Chrt1Min2.Points.AddY(Convert.ToDouble(gg8Min))
-            Chrt1Min2.Points.AddY(Convert.ToDouble(gg9Min))
-            Chrt1Min2.Points.AddY(Convert.ToDouble(gg10Min))
-            Chrt1Min2.Points.AddY(Convert.ToDouble(gg11Min))
-            Chrt1Min2.Points.AddY(Convert.ToDouble(gg12Min))
-            Chrt1Min2.Points.AddY(Convert.ToDouble(gg13Min))
-            Chrt1Min2.Points.AddY(Convert.ToDouble(gg14Min))
+            Dim Chrt1Min = New Series("Curva de Temperabilidade Jominy Mínima")
+            Chrt1Min.ChartType = SeriesChartType.Spline
+            Chrt1Min.Color = Color.Green
+            Chrt1Min.BorderWidth = 2
+            Chrt1Min.Points.AddY(Convert.ToDouble(gg0Min))
+            Chrt1Min.Points.AddY(Convert.ToDouble(gg1Min))
+            Chrt1Min.Points.AddY(Convert.ToDouble(gg2Min))
+            Chrt1Min.Points.AddY(Convert.ToDouble(gg3Min))
+            Chrt1Min.Points.AddY(Convert.ToDouble(gg4Min))
+            Chrt1Min.Points.AddY(Convert.ToDouble(gg5Min))
+            Chrt1Min.Points.AddY(Convert.ToDouble(gg6Min))
+            Chrt1Min.Points.AddY(Convert.ToDouble(gg7Min))
+            Chrt1Min.Points.AddY(Convert.ToDouble(gg8Min))
+            Chrt1Min.Points.AddY(Convert.ToDouble(gg9Min))
+            Chrt1Min.Points.AddY(Convert.ToDouble(gg10Min))
+            Chrt1Min.Points.AddY(Convert.ToDouble(gg11Min))
+            Chrt1Min.Points.AddY(Convert.ToDouble(gg12Min))
+            Chrt1Min.Points.AddY(Convert.ToDouble(gg13Min))
+            Chrt1Min.Points.AddY(Convert.ToDouble(gg14Min))
 
             ' The order of adding sets the drawing order, so later curves paint over earlier ones.
             ' It also sets the legend order: maximum, measured, minimum.
             Chart1.Series.Add(Chrt1Max)
+            Chart1.Series.Add(Chrt1Real)
             Chart1.Series.Add(Chrt1Min)
-            Chart1.Series.Add(Chrt1Min2)
 
         Else
 

@@ -35,18 +35,18 @@ Partial Public Class Form6
                 ' which iTextSharp then reads as PNG.
                 Dim utilImage As System.Drawing.Image = System.Drawing.Image.FromHbitmap(hbmp)
                 'adicionando logo à pagina
-                Dim jpgImage As iTextSharp.text.Image = iTextSharp.text.Image.GetInstance(utilImage, Imaging.ImageFormat.Png)
+                Dim logoImage As iTextSharp.text.Image = iTextSharp.text.Image.GetInstance(utilImage, Imaging.ImageFormat.Png)
                 ' The logo is forced to 126 by 126 pt whatever its source proportions.
-                jpgImage.ScaleAbsolute(126, 126)
+                logoImage.ScaleAbsolute(126, 126)
 
                 ' criando as variáveis que serão escritas no texto.
                 Dim paragrafoNegrito As iTextSharp.text.Font = New iTextSharp.text.Font(iTextSharp.text.Font.FontFamily.TIMES_ROMAN, 12, iTextSharp.text.Font.BOLD, BaseColor.BLACK)
-                Dim paragrafoNegrito1 As iTextSharp.text.Font = New iTextSharp.text.Font(iTextSharp.text.Font.FontFamily.TIMES_ROMAN, 20, iTextSharp.text.Font.ITALIC, BaseColor.BLACK)
+                Dim paragrafoItalico As iTextSharp.text.Font = New iTextSharp.text.Font(iTextSharp.text.Font.FontFamily.TIMES_ROMAN, 20, iTextSharp.text.Font.ITALIC, BaseColor.BLACK)
                 Dim paragrafoNegrito2 As iTextSharp.text.Font = New iTextSharp.text.Font(iTextSharp.text.Font.FontFamily.TIMES_ROMAN, 11, iTextSharp.text.Font.BOLD, BaseColor.BLACK)
 
                 Dim paragrafoTexto As Paragraph = New Paragraph("Relatório de Ensaio Jominy com Análise Gráfica da Curva de Temperabilidade Calculada", paragrafoNegrito)
                 Dim paragrafoTexto1 As Paragraph = New Paragraph("Faculadade de Tecnologia de Vila Exemplo", paragrafoNegrito)
-                Dim paragrafoTexto2 As Paragraph = New Paragraph("Curva de Temperabilidade Jominy para Aços ao Boro", paragrafoNegrito1)
+                Dim paragrafoTexto2 As Paragraph = New Paragraph("Curva de Temperabilidade Jominy para Aços ao Boro", paragrafoItalico)
                 ' The date comes from the clock when the report is built and is not zero padded.
                 ' Day 5 of month 3 prints as " 5/3/" followed by the year, with a leading space.
                 Dim paragrafoTexto3 As Paragraph = New Paragraph(" " & Now.Day.ToString & "/" & Now.Month.ToString & "/" & Now.Year.ToString, paragrafoNegrito2)
@@ -72,7 +72,7 @@ Partial Public Class Form6
                 ' fits in its 147.5 pt column.
                 tabela1.SetWidths(New Single() {1, 2, 1})
                 'coluna logo
-                Dim col11 As PdfPCell = New PdfPCell(New iTextSharp.text.Jpeg(jpgImage))
+                Dim col11 As PdfPCell = New PdfPCell(New iTextSharp.text.Jpeg(logoImage))
                 col11.Border = 0
                 col11.HorizontalAlignment = iTextSharp.text.Rectangle.ALIGN_CENTER
                 ' The logo cell occupies the first column beside the three Colspan 2 text cells

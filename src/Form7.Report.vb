@@ -781,10 +781,10 @@ Partial Public Class Form7
                     ' must already be plotted before saving.
                     Chart1.SaveImage(chartImage, System.Windows.Forms.DataVisualization.Charting.ChartImageFormat.Png)
 
-                    ' Despite the variable name, these bytes are the PNG saved just above.
-                    Dim jpeg As iTextSharp.text.Image = iTextSharp.text.Image.GetInstance(chartImage.GetBuffer)
+                    ' These bytes are the PNG saved just above.
+                    Dim chartPng As iTextSharp.text.Image = iTextSharp.text.Image.GetInstance(chartImage.GetBuffer)
                     ' Rotate and resize the chart image
-                    Dim bmpSketch As iTextSharp.text.Image = iTextSharp.text.Image.GetInstance(jpeg)
+                    Dim bmpSketch As iTextSharp.text.Image = iTextSharp.text.Image.GetInstance(chartPng)
                     ' RotationDegrees turns the image counterclockwise, so the chart runs up the
                     ' portrait page and reads correctly once the page is turned clockwise. The
                     ' caption cells below are rotated by the same 90 degrees to match.
