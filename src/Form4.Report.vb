@@ -41,11 +41,10 @@ Partial Public Class Form4
                 Arquivo.AddTitle("Curva Jominy de Temperabilidade Cálculada")
 
                 Dim bmp As Bitmap = My.Resources.logo1
-                Dim Bitmap As Bitmap = bmp
                 Dim imagem1 As System.Drawing.Image
                 ' The resource bitmap passes through a GDI bitmap handle into a new
                 ' System.Drawing.Image, which is then the source for the iText image.
-                imagem1 = System.Drawing.Image.FromHbitmap(Bitmap.GetHbitmap)
+                imagem1 = System.Drawing.Image.FromHbitmap(bmp.GetHbitmap)
                 ' The logo is embedded as PNG, not JPEG, so its pixels are kept losslessly in the
                 ' PDF.
                 Dim cabeçalho As Image = Image.GetInstance(imagem1, Imaging.ImageFormat.Png)

@@ -125,12 +125,6 @@ Partial Public Class Form4
     Dim gg14 As Decimal
 
     ''' <summary>
-    ''' Inside Form4 the name StripLine resolves to this Decimal field, so the chart type of the
-    ''' same name has to be written with its namespace anywhere in this class.
-    ''' </summary>
-    Dim StripLine As Decimal
-
-    ''' <summary>
     ''' The Min set repeats the unsuffixed field names with a Min suffix, and the Max set below does
     ''' the same with Max. A field added to one of the three sets needs its counterparts in the
     ''' other two, or the range results fall out of step with the single result.
@@ -203,8 +197,6 @@ Partial Public Class Form4
     Dim gg12Min As Decimal
     Dim gg13Min As Decimal
     Dim gg14Min As Decimal
-
-    Dim StripLineMin As Decimal
 
     Dim percMin As Decimal
     Dim permgMin As Decimal
@@ -294,8 +286,6 @@ Partial Public Class Form4
     Dim gg12Max As Decimal
     Dim gg13Max As Decimal
     Dim gg14Max As Decimal
-
-    Dim StripLineMax As Decimal
 
     Dim percMax As Decimal
     Dim permgMax As Decimal

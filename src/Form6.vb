@@ -123,12 +123,6 @@ Partial Public Class Form6
     Dim gg14 As Decimal
 
     ''' <summary>
-    ''' Inside this class an unqualified StripLine means this Decimal field. The charting StripLine
-    ''' type must be written with its full namespace here.
-    ''' </summary>
-    Dim StripLine As Decimal
-
-    ''' <summary>
     ''' These are the Min twins of the nominal fields. They are zero until a calculation assigns
     ''' them.
     ''' </summary>
@@ -197,8 +191,6 @@ Partial Public Class Form6
     Dim gg12Min As Decimal
     Dim gg13Min As Decimal
     Dim gg14Min As Decimal
-
-    Dim StripLineMin As Decimal
 
     Dim percMin As Decimal
     Dim permgMin As Decimal
@@ -292,8 +284,6 @@ Partial Public Class Form6
     Dim gg12Max As Decimal
     Dim gg13Max As Decimal
     Dim gg14Max As Decimal
-
-    Dim StripLineMax As Decimal
 
     Dim percMax As Decimal
     Dim permgMax As Decimal
