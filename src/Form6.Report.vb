@@ -1,8 +1,8 @@
 Imports System.Windows.Forms.DataVisualization.Charting
-Imports itextsharp
+Imports iTextSharp
 Imports System.IO
-Imports itextsharp.text
-Imports itextsharp.text.pdf
+Imports iTextSharp.text
+Imports iTextSharp.text.pdf
 
 Partial Public Class Form6
     Inherits System.Windows.Forms.Form
