@@ -29,8 +29,8 @@ Partial Public Class Form6
             txt_C.Focus()
         Else
             ' These pair checks test only the Min box against the lower limit and only the Max box
-            ' against the upper limit, but for carbon, whose Min box the Min pass's FB chain reads
-            ' again, so it is held to 0.90 too. A failure clears both boxes. Execution does not stop, and
+            ' against the upper limit; for carbon, the Min box is held to 0.90 too, since the Min
+            ' pass's FB chain reads it again. A failure clears both boxes. Execution does not stop, and
             ' the cleared Min box is later caught by the Min pass blank test. When several checks
             ' fail, each one shows its own message box, and focus ends on the last box cleared.
             If CDbl(Txt_Cmin.Text) < 0.01 Or CDbl(Txt_Cmin.Text) > 0.9 Or CDbl(Txt_CMax.Text) > 0.9 Then
